@@ -84,7 +84,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Applies the same rule when the box is unchecked after mode 2 was chosen.
     ''' </summary>
-    Private Sub CheckBox_FRDispEn_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckBox_FRDispEn_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox_FRDispEn.CheckedChanged
         If (CheckBox_FRDispEn.Checked = True) Then
 
         Else
@@ -98,7 +98,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Each button below sets exactly one of the four flags before opening its dialog.
     ''' </summary>
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         publicva.F_Debugging_Type = False
         publicva.F_Debugging = True
         publicva.F_WriteParrword = False
@@ -107,7 +107,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
 
         publicva.F_Debugging = True
         publicva.F_Debugging_Type = False
@@ -116,7 +116,7 @@ Partial Public Class Form1
         读频提示框.ShowDialog()
     End Sub
 
-    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         publicva.F_Debugging_Type = True
         publicva.F_Debugging = False
         publicva.F_WriteParrword = False
@@ -125,7 +125,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub Button密码修改_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button密码修改_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button密码修改.Click
         publicva.F_Debugging_Type = False
         publicva.F_Debugging = False
         publicva.F_WriteParrword = True
@@ -134,7 +134,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub Button读密码_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button读密码_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button读密码.Click
         publicva.F_Debugging_Type = False
         publicva.F_Debugging = False
         publicva.F_WriteParrword = False
@@ -215,7 +215,7 @@ Partial Public Class Form1
     ''' Only D, N, I, digits, the decimal point and backspace get through. Letters must be upper
     ''' case.
     ''' </summary>
-    Private Sub ComboBox亚音频编码_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ComboBox亚音频解码.KeyPress
+    Private Sub ComboBox亚音频编码_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ComboBox亚音频编码.KeyPress
         If CStr(e.KeyChar) = "D" Or CStr(e.KeyChar) = "N" Or CStr(e.KeyChar) = "I" Or Char.IsDigit(e.KeyChar) = True Or CStr(e.KeyChar) = "." Or e.KeyChar = ControlChars.Back Then
             e.Handled = False
             Exit Sub
@@ -268,7 +268,7 @@ Partial Public Class Form1
         e.Handled = True
     End Sub
 
-    Private Sub ComboBox亚音频编码_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles ComboBox亚音频解码.Validating
+    Private Sub ComboBox亚音频编码_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles ComboBox亚音频编码.Validating
         Dim TempStr As String
         Dim US As Double
         TempStr = Me.ComboBox亚音频编码.Text
@@ -304,7 +304,7 @@ Partial Public Class Form1
     ''' Digits and backspace only. The band frequency and band password boxes below use the same
     ''' filter.
     ''' </summary>
-    Private Sub TextBox频段频率1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub TextBox频段频率1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox频段频率1.KeyPress
         If Char.IsDigit(e.KeyChar) = True Or e.KeyChar = ControlChars.Back Then
             e.Handled = False
             Exit Sub
@@ -312,7 +312,7 @@ Partial Public Class Form1
         e.Handled = True
     End Sub
 
-    Private Sub TextBox频段2频率_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub TextBox频段2频率_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox频段2频率.KeyPress
         If Char.IsDigit(e.KeyChar) = True Or e.KeyChar = ControlChars.Back Then
             e.Handled = False
             Exit Sub
@@ -343,7 +343,7 @@ Partial Public Class Form1
     End Sub
 
 
-    Private Sub TextBox频段1密码_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub TextBox频段1密码_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox频段1密码.KeyPress
         If Char.IsDigit(e.KeyChar) = True Or e.KeyChar = ControlChars.Back Then
             e.Handled = False
             Exit Sub
@@ -351,7 +351,7 @@ Partial Public Class Form1
         e.Handled = True
     End Sub
 
-    Private Sub TextBox频段2密码_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub TextBox频段2密码_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox频段2密码.KeyPress
         If Char.IsDigit(e.KeyChar) = True Or e.KeyChar = ControlChars.Back Then
             e.Handled = False
             Exit Sub
@@ -362,13 +362,13 @@ Partial Public Class Form1
     ''' <summary>
     ''' A band frequency must be exactly three digits. Anything else is reset to a fixed default.
     ''' </summary>
-    Private Sub TextBox频段频率1_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TextBox频段频率1_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox频段频率1.LostFocus
         If Me.TextBox频段频率1.Text.Length <> 3 Then
             Me.TextBox频段频率1.Text = 246
         End If
     End Sub
 
-    Private Sub TextBox频段2频率_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TextBox频段2频率_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox频段2频率.LostFocus
         If Me.TextBox频段2频率.Text.Length <> 3 Then
             Me.TextBox频段2频率.Text = 244
         End If
@@ -377,13 +377,13 @@ Partial Public Class Form1
     ''' <summary>
     ''' A band password must be exactly six digits. Anything else is reset to a fixed default.
     ''' </summary>
-    Private Sub TextBox频段1密码_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TextBox频段1密码_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox频段1密码.LostFocus
         If Me.TextBox频段1密码.Text.Length <> 6 Then
             Me.TextBox频段1密码.Text = 771081
         End If
     End Sub
 
-    Private Sub TextBox频段2密码_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TextBox频段2密码_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox频段2密码.LostFocus
         If Me.TextBox频段2密码.Text.Length <> 6 Then
             Me.TextBox频段2密码.Text = 771082
         End If
@@ -414,7 +414,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Band count index n offers band numbers 0 to n and selects the highest one.
     ''' </summary>
-    Private Sub ComboBox频段数_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ComboBox频段数_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox频段数.SelectedIndexChanged
         Dim i As Integer
         Select Case Me.ComboBox频段数.SelectedIndex
             Case 0
@@ -441,7 +441,7 @@ Partial Public Class Form1
     ''' A non-zero band number is kept only in type mode 0 with work mode 1. Every other mix forces
     ''' band 0.
     ''' </summary>
-    Private Sub ComboBox频段号_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ComboBox频段号_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox频段号.SelectedIndexChanged
         If ComboBoxSpread_Type_Mode.SelectedIndex = 0 Then
             If ComboBox工作模式.SelectedIndex = 1 Then
 
@@ -474,7 +474,7 @@ Partial Public Class Form1
     ''' Resets the channel table. Rows 0 to 79 get default channels and rows 80 to 198 are blanked,
     ''' so the grid must have at least 199 rows.
     ''' </summary>
-    Private Sub 恢复出厂设置ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 恢复出厂设置ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 恢复出厂设置ToolStripMenuItem.Click
         Dim US As Double
         Dim a As Integer
 
@@ -524,7 +524,7 @@ Partial Public Class Form1
     ''' Type_Mode is stored before the F_Type_Mode check, so it follows the combo box even when the
     ''' presets are skipped.
     ''' </summary>
-    Private Sub ComboBoxSpread_Type_Mode_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ComboBoxSpread_Type_Mode_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBoxSpread_Type_Mode.SelectedIndexChanged
         publicva.Type_Mode = ComboBoxSpread_Type_Mode.SelectedIndex
         Dim a As Integer
         If ComboBoxSpread_Type_Mode.SelectedIndex = 0 Then
@@ -594,7 +594,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub CheckBoxChangeSTEPEn_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckBoxChangeSTEPEn_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBoxChangeSTEPEn.CheckedChanged
         If Me.CheckBoxChangeSTEPEn.Checked = True Then
             Me.ComboBox步进频率.Enabled = True
         Else
@@ -691,7 +691,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' A DTMF change runs the same squelch rule.
     ''' </summary>
-    Private Sub ComboBoxDTMF_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ComboBoxDTMF_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBoxDTMF.SelectedIndexChanged
         ComboBox亚音频解码_SelectedIndexChanged(sender, e)
     End Sub
 
@@ -699,7 +699,7 @@ Partial Public Class Form1
     ''' Any DTMF signalling choice other than the first turns on sending ANI, and the first choice
     ''' turns it off.
     ''' </summary>
-    Private Sub ComboBox_DTMF信令_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ComboBox_DTMF信令_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox_DTMF信令.SelectedIndexChanged
         If Me.ComboBox_DTMF信令.SelectedIndex <> 0 Then
             Me.CheckBox发送ANI.Checked = True
         Else
@@ -707,7 +707,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub TextBox_开机密码_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub TextBox_开机密码_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox_开机密码.KeyPress
         If Char.IsDigit(e.KeyChar) = True Or e.KeyChar = ControlChars.Back Then
             e.Handled = False
             Exit Sub
@@ -718,10 +718,21 @@ Partial Public Class Form1
     ''' <summary>
     ''' The power-on password must be exactly six digits. Any other length clears it.
     ''' </summary>
-    Private Sub TextBox_开机密码_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TextBox_开机密码_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox_开机密码.LostFocus
         If Me.TextBox_开机密码.Text.ToString.Length <> 6 Then
             Me.TextBox_开机密码.Text = ""
         End If
+    End Sub
+
+    ''' <summary>
+    ''' Keeps MaxFreq and MinFreq (Hz) in step with the range boxes, and the offset limits at 0 to the
+    ''' range's width.
+    ''' </summary>
+    Private Sub TextBoxFreqRang_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBoxMaxFreqRang.TextChanged, TextBoxMinFreqRang.TextChanged
+        MaxFreq = Math.Round(Val(TextBoxMaxFreqRang.Text) * 1000000)
+        MinFreq = Math.Round(Val(TextBoxMinFreqRang.Text) * 1000000)
+        SFTMaxFreq = MaxFreq - MinFreq
+        SFTMinFreq = 0
     End Sub
 
 End Class

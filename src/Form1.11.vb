@@ -5,7 +5,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Allows only signalling-code characters: digits, #, *, A-D and backspace.
     ''' </summary>
-    Private Sub TextBox_ANIID_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub TextBox_ANIID_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox_ANIID.KeyPress
 
         ' Char.IsDigit also accepts non-ASCII decimal digits, such as fullwidth or Arabic-Indic
         ' ones, so those pass this filter too. Or evaluates every comparison, which gives the same
@@ -50,7 +50,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Same filter as TextBox_ANIID_KeyPress.
     ''' </summary>
-    Private Sub TextBox_ANI_EndTx_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub TextBox_ANI_EndTx_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox_ANI_EndTx.KeyPress
 
         If (Char.IsDigit(e.KeyChar) Or (e.KeyChar = "#") Or (e.KeyChar = "*") Or (e.KeyChar = "A") Or (e.KeyChar = "B") _
         Or (e.KeyChar = "C") Or (e.KeyChar = "D") Or (e.KeyChar = ControlChars.Back) Or (e.KeyChar = "a") Or (e.KeyChar = "b") Or (e.KeyChar = "c") Or (e.KeyChar = "d")) Then
@@ -69,48 +69,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Same filter as TextBox_ANIID_KeyPress.
     ''' </summary>
-    Private Sub TextBox遥晕_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
-
-        If (Char.IsDigit(e.KeyChar) Or (e.KeyChar = "#") Or (e.KeyChar = "*") Or (e.KeyChar = "A") Or (e.KeyChar = "B") _
-        Or (e.KeyChar = "C") Or (e.KeyChar = "D") Or (e.KeyChar = ControlChars.Back) Or (e.KeyChar = "a") Or (e.KeyChar = "b") Or (e.KeyChar = "c") Or (e.KeyChar = "d")) Then
-
-            If Char.IsLower(e.KeyChar) Then e.KeyChar = Char.ToUpper(e.KeyChar)
-
-            e.Handled = False
-
-        Else
-
-            e.Handled = True
-
-        End If
-
-    End Sub
-
-    ''' <summary>
-    ''' Same filter as TextBox_ANIID_KeyPress.
-    ''' </summary>
-    Private Sub TextBox遥毙_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
-
-
-        If (Char.IsDigit(e.KeyChar) Or (e.KeyChar = "#") Or (e.KeyChar = "*") Or (e.KeyChar = "A") Or (e.KeyChar = "B") _
-        Or (e.KeyChar = "C") Or (e.KeyChar = "D") Or (e.KeyChar = ControlChars.Back) Or (e.KeyChar = "a") Or (e.KeyChar = "b") Or (e.KeyChar = "c") Or (e.KeyChar = "d")) Then
-
-            If Char.IsLower(e.KeyChar) Then e.KeyChar = Char.ToUpper(e.KeyChar)
-
-            e.Handled = False
-
-        Else
-
-            e.Handled = True
-
-        End If
-    End Sub
-
-    ''' <summary>
-    ''' Same filter as TextBox_ANIID_KeyPress.
-    ''' </summary>
-    Private Sub TextBox激活_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
-
+    Private Sub TextBox遥晕_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox遥晕.KeyPress
 
         If (Char.IsDigit(e.KeyChar) Or (e.KeyChar = "#") Or (e.KeyChar = "*") Or (e.KeyChar = "A") Or (e.KeyChar = "B") _
         Or (e.KeyChar = "C") Or (e.KeyChar = "D") Or (e.KeyChar = ControlChars.Back) Or (e.KeyChar = "a") Or (e.KeyChar = "b") Or (e.KeyChar = "c") Or (e.KeyChar = "d")) Then
@@ -130,7 +89,8 @@ Partial Public Class Form1
     ''' <summary>
     ''' Same filter as TextBox_ANIID_KeyPress.
     ''' </summary>
-    Private Sub TextBox_紧急报警码_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub TextBox遥毙_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox遥毙.KeyPress
+
 
         If (Char.IsDigit(e.KeyChar) Or (e.KeyChar = "#") Or (e.KeyChar = "*") Or (e.KeyChar = "A") Or (e.KeyChar = "B") _
         Or (e.KeyChar = "C") Or (e.KeyChar = "D") Or (e.KeyChar = ControlChars.Back) Or (e.KeyChar = "a") Or (e.KeyChar = "b") Or (e.KeyChar = "c") Or (e.KeyChar = "d")) Then
@@ -146,6 +106,44 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Public Delegate Sub DelegateForm(ByVal name As String)
+    ''' <summary>
+    ''' Same filter as TextBox_ANIID_KeyPress.
+    ''' </summary>
+    Private Sub TextBox激活_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox激活.KeyPress
+
+
+        If (Char.IsDigit(e.KeyChar) Or (e.KeyChar = "#") Or (e.KeyChar = "*") Or (e.KeyChar = "A") Or (e.KeyChar = "B") _
+        Or (e.KeyChar = "C") Or (e.KeyChar = "D") Or (e.KeyChar = ControlChars.Back) Or (e.KeyChar = "a") Or (e.KeyChar = "b") Or (e.KeyChar = "c") Or (e.KeyChar = "d")) Then
+
+            If Char.IsLower(e.KeyChar) Then e.KeyChar = Char.ToUpper(e.KeyChar)
+
+            e.Handled = False
+
+        Else
+
+            e.Handled = True
+
+        End If
+
+    End Sub
+
+    ''' <summary>
+    ''' Same filter as TextBox_ANIID_KeyPress.
+    ''' </summary>
+    Private Sub TextBox_紧急报警码_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox_紧急报警码.KeyPress
+
+        If (Char.IsDigit(e.KeyChar) Or (e.KeyChar = "#") Or (e.KeyChar = "*") Or (e.KeyChar = "A") Or (e.KeyChar = "B") _
+        Or (e.KeyChar = "C") Or (e.KeyChar = "D") Or (e.KeyChar = ControlChars.Back) Or (e.KeyChar = "a") Or (e.KeyChar = "b") Or (e.KeyChar = "c") Or (e.KeyChar = "d")) Then
+
+            If Char.IsLower(e.KeyChar) Then e.KeyChar = Char.ToUpper(e.KeyChar)
+
+            e.Handled = False
+
+        Else
+
+            e.Handled = True
+
+        End If
+    End Sub
 
 End Class

@@ -140,7 +140,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub DataGridView3_EditingControlShowing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewEditingControlShowingEventArgs)
+    Private Sub DataGridView3_EditingControlShowing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewEditingControlShowingEventArgs) Handles DataGridView3.EditingControlShowing
         If Me.DataGridView3.CurrentCell.ColumnIndex = 1 Then
             Dim TextBox_1 As New DataGridViewTextBoxEditingControl
             TextBox_1 = e.Control
@@ -168,7 +168,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub DataGridView3_CellClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub DataGridView3_CellClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView3.CellClick
         Dim RowIndex As Integer
         RowIndex = Me.DataGridView3.CurrentCell.RowIndex '获取焦点所在行号
         ' Value.ToString fails on a cell with no value, so the catch treats that case like an
@@ -184,7 +184,7 @@ Partial Public Class Form1
         End Try
     End Sub
 
-    Private Sub DataGridView3_CellEndEdit(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub DataGridView3_CellEndEdit(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView3.CellEndEdit
         Dim Row_Hang As Integer
         Dim Col_Lie As Integer
         Dim Row_name As String
@@ -311,7 +311,7 @@ Partial Public Class Form1
     End Sub
 
     'datagrideview3 所在行上加序号
-    Private Sub DataGridView3_RowPostPaint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewRowPostPaintEventArgs)
+    Private Sub DataGridView3_RowPostPaint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewRowPostPaintEventArgs) Handles DataGridView3.RowPostPaint
         Dim b As Brush
         b = New SolidBrush(Me.DataGridView3.RowHeadersDefaultCellStyle.ForeColor)
         e.Graphics.DrawString((e.RowIndex + 1).ToString, Me.DataGridView3.DefaultCellStyle.Font, b, e.RowBounds.Location.X + 10, e.RowBounds.Location.Y + 5)

@@ -294,7 +294,7 @@ Partial Public Class Form1
         Call ApplyResouce(AboutBox关于, resources)
         ' The version placeholders {0} to {3} come back with each ApplyResources, so the text is
         ' formatted only after it.
-        Me.AboutBox关于.LabelVersion.Text = String.Format(Me.AboutBox关于.LabelVersion.Text, My.Application.Info.Version.Major, _
+        AboutBox关于.LabelVersion.Text = String.Format(AboutBox关于.LabelVersion.Text, My.Application.Info.Version.Major, _
                                                          My.Application.Info.Version.Minor, My.Application.Info.Version.Build, My.Application.Info.Version.Revision)
     End Sub
 #End Region

@@ -544,7 +544,7 @@ Partial Public Class Form1
     ''' not only Bit7. Each holds 0 to 255. Converting a larger or negative value into one raises
     ''' OverflowException while integer overflow checks are on, which is the default.
     ''' </summary>
-    Private Bit0, Bit1, Bit2, Bit3, Bit4, Bit5, Bit6, Bit7 As Byte
+    Private Bit0 As Byte = 1, Bit1 As Byte = 2, Bit2 As Byte = 4, Bit3 As Byte = 8, Bit4 As Byte = 16, Bit5 As Byte = 32, Bit6 As Byte = 64, Bit7 As Byte = 128
     ''' <summary>
     ''' CHSUM is a field, so it keeps its value between uses and must be set back to 0 before each
     ''' new sum starts. As an Integer it tops out at 2,147,483,647, so adding values of at most 255
@@ -552,70 +552,70 @@ Partial Public Class Form1
     ''' one byte, so where a one-byte result is wanted, take CHSUM And &amp;HFF; for example, 300
     ''' And &amp;HFF is 44.
     ''' </summary>
-    Private CHSUM As Integer
+    Private CHSUM As Integer = 199
 
     ''' <summary>
     ''' Each C_ field holds the menu-item position of one radio setting. Integer fields start at 0,
     ''' so an unassigned position reads the same as a real position 0.
     ''' </summary>
-    Private C_SCAN As Integer
-    Private C_TOT As Integer
-    Private C_VOX As Integer
-    Private C_CAL As Integer
-    Private C_ROG As Integer
-    Private C_BEP As Integer
-    Private C_KY As Integer
-    Private C_MEM As Integer
-    Private C_LED As Integer
-    Private C_POW As Integer
-    Private C_APO As Integer
-    Private C_CTSCAN As Integer
-    Private C_DCSCAN As Integer
-    Private C_SQL As Integer
-    Private C_SAV As Integer
-    Private C_MODE As Integer
-    Private C_C As Integer
-    Private C_R As Integer
-    Private C_T As Integer
-    Private C_OFFSET As Integer
-    Private C_SFT As Integer
-    Private C_STEP As Integer
-    Private C_FMR As Integer
+    Private C_SCAN As Integer = 0
+    Private C_TOT As Integer = 1
+    Private C_VOX As Integer = 2
+    Private C_CAL As Integer = 3
+    Private C_ROG As Integer = 4
+    Private C_BEP As Integer = 5
+    Private C_KY As Integer = 6
+    Private C_MEM As Integer = 7
+    Private C_LED As Integer = 8
+    Private C_POW As Integer = 9
+    Private C_APO As Integer = 10
+    Private C_CTSCAN As Integer = 11
+    Private C_DCSCAN As Integer = 12
+    Private C_SQL As Integer = 13
+    Private C_SAV As Integer = 14
+    Private C_MODE As Integer = 15
+    Private C_C As Integer = 16
+    Private C_R As Integer = 17
+    Private C_T As Integer = 18
+    Private C_OFFSET As Integer = 19
+    Private C_SFT As Integer = 20
+    Private C_STEP As Integer = 21
+    Private C_FMR As Integer = 22
     ''' <summary>
     ''' C_SCN is a separate field from C_SCAN, and C_NAM below is separate from C_NAME. Writing one
     ''' never updates the other.
     ''' </summary>
-    Private C_SCN As Integer
-    Private C_NAME As Integer
-    Private C_NAM As Integer
-    Private C_PRI As Integer
-    Private C_ANI As Integer
-    Private C_BUS As Integer
-    Private C_NW As Integer
-    Private C_VOXDEY As Integer
-    Private C_STE As Integer
-    Private C_SCR As Integer
-    Private C_DTMF As Integer
-    Private C_SQMOD As Integer
-    Private C_LIGHT As Integer
-    Private C_HomeCH As Integer
-    Private C_COMP As Integer
-    Private C_WHISPER As Integer
-    Private C_CallList As Integer
-    Private C_QuickCallID As Integer
+    Private C_SCN As Integer = 23
+    Private C_NAME As Integer = 24
+    Private C_NAM As Integer = 25
+    Private C_PRI As Integer = 26
+    Private C_ANI As Integer = 27
+    Private C_BUS As Integer = 28
+    Private C_NW As Integer = 29
+    Private C_VOXDEY As Integer = 30
+    Private C_STE As Integer = 31
+    Private C_SCR As Integer = 32
+    Private C_DTMF As Integer = 33
+    Private C_SQMOD As Integer = 34
+    Private C_LIGHT As Integer = 35
+    Private C_HomeCH As Integer = 36
+    Private C_COMP As Integer = 37
+    Private C_WHISPER As Integer = 38
+    Private C_CallList As Integer = 39
+    Private C_QuickCallID As Integer = 40
     ''' <summary>
     ''' The C_SHORTCUT_ fields hold positions of their own, apart from the setting fields above with
     ''' similar endings such as C_SCAN, C_MEM and C_HomeCH.
     ''' </summary>
-    Private C_SHORTCUT_DIS As Integer
-    Private C_SHORTCUT_FM As Integer
-    Private C_SHORTCUT_R As Integer
-    Private C_SHORTCUT_SCAN As Integer
-    Private C_SHORTCUT_SAVECH As Integer
-    Private C_SHORTCUT_MEM As Integer
-    Private C_SHORTCUT_LOCK As Integer
-    Private C_SHORTCUT_DTMFCALL As Integer
-    Private C_SHORTCUT_HOMECH As Integer
+    Private C_SHORTCUT_DIS As Integer = 41
+    Private C_SHORTCUT_FM As Integer = 42
+    Private C_SHORTCUT_R As Integer = 43
+    Private C_SHORTCUT_SCAN As Integer = 44
+    Private C_SHORTCUT_SAVECH As Integer = 45
+    Private C_SHORTCUT_MEM As Integer = 46
+    Private C_SHORTCUT_LOCK As Integer = 47
+    Private C_SHORTCUT_DTMFCALL As Integer = 48
+    Private C_SHORTCUT_HOMECH As Integer = 49
 
     ''' <summary>
     ''' Microsoft.VisualBasic.Collection is 1-based, so the first item is Item(1) and Item(0)
