@@ -15,13 +15,18 @@ Public Module App
     Public ReadOnly Property Main As Form1
         Get
             If Main_ Is Nothing Then
-                Dim Starter As New Thread(Sub() publicva.Main())
+                Launcher.Launcher.Start()
+                Dim Ready As New ManualResetEvent(False)
+                Dim Starter As New Thread(Sub()
+                                              ' The loop goes idle only once Form1_Load has run.
+                                              AddHandler Application.Idle, Sub() Ready.Set()
+                                              publicva.Main()
+                                          End Sub)
                 Starter.SetApartmentState(ApartmentState.STA)
                 Starter.IsBackground = True
                 Starter.Start()
+                Ready.WaitOne()
                 Main_ = CType(WaitForm("Form1"), Form1)
-                ' Form1_Load has run once the window shows.
-                Wait(Function() Main_.IsHandleCreated AndAlso UI(Function() Main_.Visible))
             End If
             Return Main_
         End Get
@@ -60,6 +65,11 @@ Public Module App
              End Function)
         Return Found
     End Function
+
+    ''' <summary>Raises a control's event as Windows Forms does, through its protected On... method.</summary>
+    Public Sub Raise(ByVal Target As Control, ByVal Method As String, ByVal Args As EventArgs)
+        Target.GetType().GetMethod(Method, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance, Nothing, {Args.GetType()}, Nothing).Invoke(Target, {Args})
+    End Sub
 
     ''' <summary>Waits for a message box, closes it and returns its text.</summary>
     Public Function AnswerMessage() As String
