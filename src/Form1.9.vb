@@ -149,7 +149,7 @@ Partial Public Class Form1
             res.ApplyResources(c, c.Name)
             ApplyResouce(c, res)
             ' ToolStrip items are not child controls, so a separate pass localizes them.
-            If (c.GetType().IsSubclassOf(GetType(ToolStrip))) Then
+            If (TypeOf c Is ToolStrip) Then
                 ApplyResouce(TryCast(c, ToolStrip), res)
             End If
             If (TypeOf c Is ComboBox) Then
