@@ -11,17 +11,18 @@ Imports Xunit
 Public Module App
 
     Private Main_ As Form1
+    Private Starter As Thread
 
     Public ReadOnly Property Main As Form1
         Get
             If Main_ Is Nothing Then
                 Launcher.Launcher.Start()
                 Dim Ready As New ManualResetEvent(False)
-                Dim Starter As New Thread(Sub()
-                                              ' The loop goes idle only once Form1_Load has run.
-                                              AddHandler Application.Idle, Sub() Ready.Set()
-                                              publicva.Main()
-                                          End Sub)
+                Starter = New Thread(Sub()
+                                         ' The loop goes idle only once Form1_Load has run.
+                                         AddHandler Application.Idle, Sub() Ready.Set()
+                                         publicva.Main()
+                                     End Sub)
                 Starter.SetApartmentState(ApartmentState.STA)
                 Starter.IsBackground = True
                 Starter.Start()
@@ -80,7 +81,34 @@ Public Module App
                  UI(Sub() Box.Close())
                  Return FindForm("MessageBoxForm") Is Nothing
              End Function)
+        ' One round trip, so that the handler that showed the box has gone on past it.
+        UI(Sub() Application.DoEvents())
         Return Text
     End Function
 
+    ''' <summary>Ends the program's message loop, so that the test domain can unload.</summary>
+    Public Sub Close()
+        If Main_ Is Nothing Then Exit Sub
+        Cable.Unplug()
+        Main_.BeginInvoke(New Action(AddressOf Application.ExitThread))
+        Starter.Join(10000)
+    End Sub
+
 End Module
+
+''' <summary>
+''' Every test class is in this collection; its fixture closes the program after the last test.
+''' </summary>
+<CollectionDefinition("Program")>
+Public Class Program
+    Implements ICollectionFixture(Of Program.Ending)
+
+    Public Class Ending
+        Implements IDisposable
+
+        Public Sub Dispose() Implements IDisposable.Dispose
+            App.Close()
+        End Sub
+    End Class
+
+End Class

@@ -38,6 +38,11 @@ Public Module Cable
         End If
     End Sub
 
+    Public Sub Unplug()
+        PowerOff()
+        If Socat IsNot Nothing AndAlso Not Socat.HasExited Then Socat.Kill()
+    End Sub
+
     ''' <summary>The image as the radio saved it after the last session that wrote.</summary>
     Public Function Image() As Byte()
         Return IO.File.ReadAllBytes(ImageFile)

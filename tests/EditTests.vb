@@ -4,6 +4,7 @@ Imports Xunit
 ''' J3, J7, J8, J9, J14, J18: the editing rules of the channel grid, the frequency panel, the DTMF
 ''' page, the factory door and the type and band boxes.
 ''' </summary>
+<Collection("Program")>
 Public Class EditTests
 
     Private ReadOnly F As Form1 = App.Main

@@ -4,6 +4,7 @@ Imports Xunit
 ''' J6: the flags switch every text between Chinese and English, keep the choice in the 语言 file
 ''' and keep the channel table.
 ''' </summary>
+<Collection("Program")>
 Public Class LanguageTests
 
     <Fact>

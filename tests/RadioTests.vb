@@ -5,6 +5,7 @@ Imports Xunit
 ''' J10, J11, J12, J15, J16, J17: the prompts' sessions with the radio stand-in, as the menus and
 ''' buttons start them.
 ''' </summary>
+<Collection("Program")>
 Public Class RadioTests
 
     Private ReadOnly F As Form1 = App.Main

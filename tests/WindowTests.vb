@@ -3,6 +3,7 @@ Imports Xunit
 ''' <summary>
 ''' J1, J2, J4+J5, J13, J19: the window as Sub Main starts it, its file jobs and its exit.
 ''' </summary>
+<Collection("Program")>
 Public Class WindowTests
 
     <Fact>
