@@ -62,20 +62,22 @@ Public Module Cable
     End Sub
 
     ''' <summary>
-    ''' Opens a prompt with Open, clicks its Button1 and waits until the prompt has closed itself and
-    ''' the radio has saved what it was sent.
+    ''' Opens a prompt with Open, clicks its Button1 (unless a shortcut starts it) and waits until the
+    ''' prompt has closed itself and the radio has saved what it was sent.
     ''' </summary>
-    Public Sub Transfer(ByVal Prompt As String, ByVal Open As Action)
+    Public Sub Transfer(ByVal Prompt As String, ByVal Open As Action, Optional ByVal Click As Boolean = True)
         Dim Saved As Date = IO.File.GetLastWriteTimeUtc(ImageFile)
         Post(Open)
         Dim Shown As Form = WaitForm(Prompt)
-        UI(Sub()
-               If TypeOf Shown Is 写频提示框 Then
-                   CType(Shown, 写频提示框).Button1.PerformClick()
-               Else
-                   CType(Shown, 读频提示框).Button1.PerformClick()
-               End If
-           End Sub)
+        If Click Then
+            UI(Sub()
+                   If TypeOf Shown Is 写频提示框 Then
+                       CType(Shown, 写频提示框).Button1.PerformClick()
+                   Else
+                       CType(Shown, 读频提示框).Button1.PerformClick()
+                   End If
+               End Sub)
+        End If
         Closed(Prompt)
         If Prompt = "写频提示框" Then Wait(Function() IO.File.GetLastWriteTimeUtc(ImageFile) > Saved)
     End Sub

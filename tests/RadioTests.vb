@@ -93,8 +93,12 @@ Public Class RadioTests
         Cable.Connect(Filled(&H5A))
         Factory.Open()
         Dates(False, False)
-        UI(Sub() F.TextBox写频密码.Text = "ZZZ")
-        Transfer("写频提示框", Sub() Factory.Click(F.Button4))
+        ' F8, with its box ticked, opens the prompt and starts the write without a click.
+        UI(Sub()
+               F.TextBox写频密码.Text = "ZZZ"
+               F.CheckBox整机快捷键.Checked = True
+           End Sub)
+        Transfer("写频提示框", Sub() Raise(F, "OnKeyDown", New KeyEventArgs(Keys.F8)), False)
         Dim Image() As Byte = Cable.Image()
         Assert.Equal("TC-275", Encoding.ASCII.GetString(Image, &H10, 6))
         Assert.Equal(&HFF, Image(&H3FF0))
