@@ -499,6 +499,11 @@ Partial Public Class Form1
                 Me.DataGridView1("Column繁忙禁发", a).Value = Me.Column繁忙禁发.Items(0)
                 Me.DataGridView1("ColumnDTMF", a).Value = Me.ColumnDTMF.Items(0)
                 Me.DataGridView1("Column倒频", a).Value = Me.Column倒频.Items(0)
+                Me.DataGridView1("ColumnCompanding", a).Value = Me.ColumnCompanding.Items(0)
+                Me.DataGridView1("Column扰频", a).Value = Me.Column扰频.Items(0)
+                Me.DataGridView1("ColumnWhisper", a).Value = Me.ColumnWhisper.Items(0)
+                Me.DataGridView1("Column静噪模式", a).Value = Me.Column静噪模式.Items(0)
+                Me.DataGridView1("ColumnQuickCallID", a).Value = Me.ColumnQuickCallID.Items(0)
                 ' Aliases count from 1, so row 0 is "CH.001".
                 Me.DataGridView1("Column信道别名", a).Value = "CH." + String.Format("{0:000}", a + 1).ToString
                 US = US + 0.0125
@@ -513,6 +518,11 @@ Partial Public Class Form1
                 Me.DataGridView1("Column繁忙禁发", a).Value = ""
                 Me.DataGridView1("ColumnDTMF", a).Value = ""
                 Me.DataGridView1("Column倒频", a).Value = ""
+                Me.DataGridView1("ColumnCompanding", a).Value = ""
+                Me.DataGridView1("Column扰频", a).Value = ""
+                Me.DataGridView1("ColumnWhisper", a).Value = ""
+                Me.DataGridView1("Column静噪模式", a).Value = ""
+                Me.DataGridView1("ColumnQuickCallID", a).Value = ""
                 Me.DataGridView1("Column信道别名", a).Value = ""
             End If
         Next a
@@ -725,12 +735,12 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Keeps MaxFreq and MinFreq (Hz) in step with the range boxes, and the offset limits at 0 to the
-    ''' range's width.
+    ''' Keeps MaxFreq and MinFreq (Hz) in step with the type's widest band (扩频1上限/扩频1下限), and the
+    ''' offset limits at 0 to that band's width.
     ''' </summary>
-    Private Sub TextBoxFreqRang_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBoxMaxFreqRang.TextChanged, TextBoxMinFreqRang.TextChanged
-        MaxFreq = Math.Round(Val(TextBoxMaxFreqRang.Text) * 1000000)
-        MinFreq = Math.Round(Val(TextBoxMinFreqRang.Text) * 1000000)
+    Private Sub TextBoxFreqRang_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBoxSpread_MaxBrand_1.TextChanged, TextBoxSpread_MinBrand_1.TextChanged
+        MaxFreq = Math.Round(Val(TextBoxSpread_MaxBrand_1.Text) * 1000000)
+        MinFreq = Math.Round(Val(TextBoxSpread_MinBrand_1.Text) * 1000000)
         SFTMaxFreq = MaxFreq - MinFreq
         SFTMinFreq = 0
     End Sub

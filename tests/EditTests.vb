@@ -34,6 +34,21 @@ Public Class EditTests
         Assert.Equal("CH.080", Cell("Column信道别名", 79))
         Assert.Equal("", Cell("Column接收频率", 80))
         Assert.Equal("", Cell("Column接收频率", 150))
+
+        ' Every combo cell is set, so the rows save, open and write whole.
+        Dim File As String = IO.Path.GetTempFileName()
+        UI(Sub()
+               F.WriteLine_Text(File)
+               F.新建NToolStripMenuItem.PerformClick()
+               F.ReadLine_Text(File)
+           End Sub)
+        Assert.Equal("144.00000", Cell("Column接收频率", 0))
+        Assert.Equal(UI(Function() F.ColumnCompanding.Items(0)), Cell("ColumnCompanding", 0))
+        Assert.Equal(UI(Function() F.Column静噪模式.Items(0)), Cell("Column静噪模式", 0))
+        Cable.Connect(Cable.Filled(&HFF))
+        UI(Sub() F.TextBox写频密码.Text = "")
+        Transfer("写频提示框", Sub() F.写频WToolStripMenuItem.PerformClick())
+        Assert.Equal(144000000UI, RadioTests.Freq(Cable.Image(), &H1D50))
     End Sub
 
     <Fact>
@@ -45,7 +60,7 @@ Public Class EditTests
         Assert.Equal("CH.005", Cell("Column信道别名", 4))
 
         ' Outside the range: the message, then the new row is empty again.
-        Post(Sub() Type(F.DataGridView1, "Column接收频率", 5, "150"))
+        Post(Sub() Type(F.DataGridView1, "Column接收频率", 5, "180"))
         Assert.Contains("5K", AnswerMessage())
         Assert.Equal("", Cell("Column接收频率", 5))
         Assert.Equal("", Cell("Column信道别名", 5))
@@ -98,14 +113,14 @@ Public Class EditTests
                Raise(F.ComboBox差频方向, "OnLostFocus", EventArgs.Empty)
            End Sub)
         Assert.Equal("144.40000", UI(Function() F.TextBox发射频率.Text))
-        ' 146.0 + 1.0 is above the range: back to simplex.
+        ' 174.0 + 1.0 is above the band: back to simplex.
         UI(Sub()
-               F.TextBox接收频率.Text = "146.00000"
+               F.TextBox接收频率.Text = "174.00000"
                F.TextBox差频值.Text = "001.00000"
                F.ComboBox差频方向.SelectedIndex = 1
                Raise(F.ComboBox差频方向, "OnLostFocus", EventArgs.Empty)
            End Sub)
-        Assert.Equal("146.00000", UI(Function() F.TextBox发射频率.Text))
+        Assert.Equal("174.00000", UI(Function() F.TextBox发射频率.Text))
         Assert.Equal(0, UI(Function() F.ComboBox差频方向.SelectedIndex))
         ' The encode box checks its own text.
         UI(Sub()

@@ -10,7 +10,7 @@ Public Class RadioTests
 
     Private ReadOnly F As Form1 = App.Main
 
-    Private Shared Function Freq(ByVal Image() As Byte, ByVal Address As Integer) As UInteger
+    Friend Shared Function Freq(ByVal Image() As Byte, ByVal Address As Integer) As UInteger
         Return CUInt(Image(Address)) << 24 Or CUInt(Image(Address + 1)) << 16 Or CUInt(Image(Address + 2)) << 8 Or Image(Address + 3)
     End Function
 
@@ -85,6 +85,10 @@ Public Class RadioTests
         UI(Sub() F.NumericUpDownSI_CTRL0.Value = 1)
         Transfer("读频提示框", Sub() Factory.Click(F.Button2))
         Assert.Equal(99D, UI(Function() F.NumericUpDownSI_CTRL0.Value))
+        ' The band records read back through the band's own limits, and write again.
+        Assert.Equal("136.00000", UI(Function() F.TextBoxSpread_MinBrand_1.Text))
+        Transfer("写频提示框", Sub() Factory.Click(F.Button3))
+        Assert.Equal(136000000UI, Freq(Cable.Image(), &H1850))
     End Sub
 
     <Fact>
