@@ -190,21 +190,22 @@ Partial Public Class Form1
             ch = String.Format("{0:###.0}", US)
         End If
         ' The new value goes into both lists, so decode and encode can each take any tone entered
-        ' in either column.
+        ' in either column. Each list is checked for the value as it is stored, such as "67.0"
+        ' for a typed "67".
         If DataGridView1.CurrentCell.ColumnIndex = 2 Then
             If Me.Column亚音频解码.Items.Contains(e.FormattedValue) = False Then
-                Me.Column亚音频解码.Items.Add(ch)
+                If Me.Column亚音频解码.Items.Contains(ch) = False Then Me.Column亚音频解码.Items.Add(ch)
                 Me.DataGridView1("Column亚音频解码", a).Value = ch
-                If Me.Column亚音频编码.Items.Contains(e.FormattedValue) = False Then
+                If Me.Column亚音频编码.Items.Contains(ch) = False Then
                     Me.Column亚音频编码.Items.Add(ch)
                 End If
             End If
         End If
         If DataGridView1.CurrentCell.ColumnIndex = 3 Then
             If Me.Column亚音频编码.Items.Contains(e.FormattedValue) = False Then
-                Me.Column亚音频编码.Items.Add(ch)
+                If Me.Column亚音频编码.Items.Contains(ch) = False Then Me.Column亚音频编码.Items.Add(ch)
                 Me.DataGridView1("Column亚音频编码", a).Value = ch
-                If Me.Column亚音频解码.Items.Contains(e.FormattedValue) = False Then
+                If Me.Column亚音频解码.Items.Contains(ch) = False Then
                     Me.Column亚音频解码.Items.Add(ch)
                 End If
             End If

@@ -48,6 +48,7 @@ Partial Public Class Form1
         If Me.DataGridView1.CurrentCell.ColumnIndex < 2 Then
             Dim tb As New DataGridViewTextBoxEditingControl
             tb = e.Control
+            RemoveHandler tb.KeyPress, AddressOf Cells_KeyPress
             AddHandler tb.KeyPress, AddressOf Cells_KeyPress
         ElseIf (Me.DataGridView1.CurrentCell.ColumnIndex = 2 Or Me.DataGridView1.CurrentCell.ColumnIndex = 3) Then
             EditCellComboBox = New DataGridViewComboBoxEditingControl
@@ -59,6 +60,7 @@ Partial Public Class Form1
                 .MaxLength = 5
                 .AutoCompleteCustomSource.Clear()
             End With
+            RemoveHandler EditCellComboBox.KeyPress, AddressOf Cells_KeyPress
             AddHandler EditCellComboBox.KeyPress, AddressOf Cells_KeyPress
         ElseIf Me.DataGridView1.CurrentCell.ColumnIndex = CHNameColumnIndex Then    '由于双击时会触发多次EditingControlShowing事件，加上三次“确定”对话框，所以在此处判断解决
             Dim tbs As New DataGridViewTextBoxEditingControl
@@ -67,6 +69,7 @@ Partial Public Class Form1
             ' F_KeyPress is cleared for each new edit, so the warning in Cells_KeyPress shows at
             ' most once per edit rather than once per rejected key.
             F_KeyPress = False
+            RemoveHandler tbs.KeyPress, AddressOf Cells_KeyPress
             AddHandler tbs.KeyPress, AddressOf Cells_KeyPress
         End If
     End Sub
@@ -259,13 +262,13 @@ Partial Public Class Form1
 
     Private Sub COMToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles COMToolStripMenuItem.Click
         Dim SelectIndex As Integer
-        SelectIndex = COMToolStripMenuItem.ComboBox.SelectedIndex
+        Dim PortName As String = COMToolStripMenuItem.ComboBox.Text
         Me.COMToolStripMenuItem.ComboBox.Items.Clear()
         GetSerialPortNames()
-        ' FindString matches by prefix. If the earlier text is not found after the refresh, the
-        ' first port is chosen. Otherwise the old index is reused, so it points to whatever port
-        ' now sits at that position.
-        If -1 = Me.COMToolStripMenuItem.ComboBox.FindString(Me.COMToolStripMenuItem.ComboBox.Text) Then
+        ' The earlier port is looked up by its whole name in the refreshed list, where it may sit
+        ' at another position. If it is gone, the first port is chosen.
+        SelectIndex = Me.COMToolStripMenuItem.ComboBox.FindStringExact(PortName)
+        If -1 = SelectIndex Then
             Me.COMToolStripMenuItem.ComboBox.SelectedIndex = 0
         Else
             Me.COMToolStripMenuItem.ComboBox.SelectedIndex = SelectIndex
@@ -308,6 +311,7 @@ Partial Public Class Form1
         ' Writes the 1-based row number into the row header, 10 and 5 pixels in from the row's
         ' top-left corner. Row index 0 shows "1".
         e.Graphics.DrawString((e.RowIndex + 1).ToString, Me.DataGridView1.DefaultCellStyle.Font, b, e.RowBounds.Location.X + 10, e.RowBounds.Location.Y + 5)
+        b.Dispose()
     End Sub
 
     'datagrideview3 所在行上加序号
@@ -315,6 +319,7 @@ Partial Public Class Form1
         Dim b As Brush
         b = New SolidBrush(Me.DataGridView3.RowHeadersDefaultCellStyle.ForeColor)
         e.Graphics.DrawString((e.RowIndex + 1).ToString, Me.DataGridView3.DefaultCellStyle.Font, b, e.RowBounds.Location.X + 10, e.RowBounds.Location.Y + 5)
+        b.Dispose()
     End Sub
 
     Private Sub 读频RToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 读频RToolStripMenuItem.Click
@@ -368,7 +373,7 @@ Partial Public Class Form1
         OpenFileDialog1.FileName = ""
         OpenFileDialog1.Filter = "f_save files (*.dac)|*.dac"
         Try
-            OpenFileDialog1.InitialDirectory = (SaveFileDialog1.FileName)
+            If SaveFileDialog1.FileName <> "" Then OpenFileDialog1.InitialDirectory = IO.Path.GetDirectoryName(SaveFileDialog1.FileName)
         Catch ex As Exception
             OpenFileDialog1.InitialDirectory = "C:\"
         End Try
@@ -391,7 +396,7 @@ Partial Public Class Form1
         SaveFileDialog1.Title = "保存"
         SaveFileDialog1.Filter = "f_save files (*.dac)|*.dac"
         Try
-            SaveFileDialog1.InitialDirectory = OpenFileDialog1.FileName
+            If OpenFileDialog1.FileName <> "" Then SaveFileDialog1.InitialDirectory = IO.Path.GetDirectoryName(OpenFileDialog1.FileName)
         Catch ex As Exception
             SaveFileDialog1.InitialDirectory = "C:\"
         End Try

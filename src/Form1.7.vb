@@ -1343,27 +1343,27 @@ Partial Public Class Form1
                 Channel_Freq_Write(Channel * 16 + 7504 + 4, DataGridView1.Item("Column发射频率", Channel).Value)
                 CTCSS_DCS_Freq_Write(Channel * 16 + 7504 + 8, DataGridView1.Item("Column亚音频解码", Channel).Value)
                 CTCSS_DCS_Freq_Write(Channel * 16 + 7504 + 10, DataGridView1.Item("Column亚音频编码", Channel).Value)
-                ' IndexOf gives -1 for a value not in the column's item list. Because the fields
-                ' are combined with +=, such a value, or an index wider than its field, changes
-                ' neighbouring bits instead of failing.
-                Channel_Data_Byte(Channel * 16 + 7504 + 12) = Column繁忙禁发.Items.IndexOf(DataGridView1.Item("Column繁忙禁发", Channel).Value)
-                Channel_Data_Byte(Channel * 16 + 7504 + 12) += Column宽窄带.Items.IndexOf(DataGridView1.Item("Column宽窄带", Channel).Value) << 2
-                Channel_Data_Byte(Channel * 16 + 7504 + 12) += ColumnCompanding.Items.IndexOf(DataGridView1.Item("ColumnCompanding", Channel).Value) << 3
+                ' IndexOf gives -1 for a value not in the column's item list, such as an emptied
+                ' cell; Math.Max stores it as the list's first item. Because the fields are
+                ' combined with +=, an index wider than its field changes neighbouring bits.
+                Channel_Data_Byte(Channel * 16 + 7504 + 12) = Math.Max(0, Column繁忙禁发.Items.IndexOf(DataGridView1.Item("Column繁忙禁发", Channel).Value))
+                Channel_Data_Byte(Channel * 16 + 7504 + 12) += Math.Max(0, Column宽窄带.Items.IndexOf(DataGridView1.Item("Column宽窄带", Channel).Value)) << 2
+                Channel_Data_Byte(Channel * 16 + 7504 + 12) += Math.Max(0, ColumnCompanding.Items.IndexOf(DataGridView1.Item("ColumnCompanding", Channel).Value)) << 3
 
-                Channel_Data_Byte(Channel * 16 + 7504 + 12) += Column扫描添加.Items.IndexOf(DataGridView1.Item("Column扫描添加", Channel).Value) << 4
-                Channel_Data_Byte(Channel * 16 + 7504 + 12) += Column发射功率.Items.IndexOf(DataGridView1.Item("Column发射功率", Channel).Value) << 5
-                Channel_Data_Byte(Channel * 16 + 7504 + 12) += Column扰频.Items.IndexOf(DataGridView1.Item("Column扰频", Channel).Value) << 6
-                Channel_Data_Byte(Channel * 16 + 7504 + 12) += ColumnDTMF.Items.IndexOf(DataGridView1.Item("ColumnDTMF", Channel).Value) << 7
+                Channel_Data_Byte(Channel * 16 + 7504 + 12) += Math.Max(0, Column扫描添加.Items.IndexOf(DataGridView1.Item("Column扫描添加", Channel).Value)) << 4
+                Channel_Data_Byte(Channel * 16 + 7504 + 12) += Math.Max(0, Column发射功率.Items.IndexOf(DataGridView1.Item("Column发射功率", Channel).Value)) << 5
+                Channel_Data_Byte(Channel * 16 + 7504 + 12) += Math.Max(0, Column扰频.Items.IndexOf(DataGridView1.Item("Column扰频", Channel).Value)) << 6
+                Channel_Data_Byte(Channel * 16 + 7504 + 12) += Math.Max(0, ColumnDTMF.Items.IndexOf(DataGridView1.Item("ColumnDTMF", Channel).Value)) << 7
                 ' Byte 13 holds the squelch mode from bit 0, shift direction from bit 3, reverse
                 ' in bit 5 and whisper from bit 6.
-                Channel_Data_Byte(Channel * 16 + 7504 + 13) = Column静噪模式.Items.IndexOf(DataGridView1.Item("Column静噪模式", Channel).Value)
+                Channel_Data_Byte(Channel * 16 + 7504 + 13) = Math.Max(0, Column静噪模式.Items.IndexOf(DataGridView1.Item("Column静噪模式", Channel).Value))
                 ' The shift direction comes from comparing the receive and transmit frequencies.
                 ' The record at 7472 instead takes it from ComboBox差频方向.
                 Channel_Data_Byte(Channel * 16 + 7504 + 13) += Get_SFT_Flag(DataGridView1.Item("Column接收频率", Channel).Value, DataGridView1.Item("Column发射频率", Channel).Value) << 3
 
-                Channel_Data_Byte(Channel * 16 + 7504 + 13) += Column倒频.Items.IndexOf(DataGridView1.Item("Column倒频", Channel).Value) << 5
-                Channel_Data_Byte(Channel * 16 + 7504 + 13) += ColumnWhisper.Items.IndexOf(DataGridView1.Item("ColumnWhisper", Channel).Value) << 6
-                Channel_Data_Byte(Channel * 16 + 7504 + 14) = ColumnQuickCallID.Items.IndexOf(DataGridView1.Item("ColumnQuickCallID", Channel).Value)
+                Channel_Data_Byte(Channel * 16 + 7504 + 13) += Math.Max(0, Column倒频.Items.IndexOf(DataGridView1.Item("Column倒频", Channel).Value)) << 5
+                Channel_Data_Byte(Channel * 16 + 7504 + 13) += Math.Max(0, ColumnWhisper.Items.IndexOf(DataGridView1.Item("ColumnWhisper", Channel).Value)) << 6
+                Channel_Data_Byte(Channel * 16 + 7504 + 14) = Math.Max(0, ColumnQuickCallID.Items.IndexOf(DataGridView1.Item("ColumnQuickCallID", Channel).Value))
                 '------------------------------------------------------------------------
                 If DataGridView1.Item("Column信道别名", Channel).Value = "" Then
                     For Num_Flag = 0 To 7

@@ -307,8 +307,8 @@ Partial Public Class Form1
             '默认频率 144
             Temp_freq = 144
         Else
-            ' Assigning the text to a Double throws on non-numeric input.
-            Temp_freq = TextBox发射频率.Text
+            ' Val reads text that is no number, such as a lone ".", as 0, which is out of range.
+            Temp_freq = Val(TextBox发射频率.Text)
             Temp_freq = Freq_Change_Value(Temp_freq, MaxFreq, MinFreq)
             ' A result of 0 from Freq_Change_Value is treated as out of range and falls back to
             ' 144.
@@ -328,7 +328,7 @@ Partial Public Class Form1
             '默认频率 144
             Temp_freq = 144
         Else
-            Temp_freq = TextBox接收频率.Text
+            Temp_freq = Val(TextBox接收频率.Text)
             Temp_freq = Freq_Change_Value(Temp_freq, MaxFreq, MinFreq)
             If Temp_freq = 0 Then
                 MsgBox_Freq()
@@ -400,7 +400,7 @@ Partial Public Class Form1
         If TextBox差频值.Text = "" Then
             Temp_freq = 0
         Else
-            Temp_freq = TextBox差频值.Text
+            Temp_freq = Val(TextBox差频值.Text)
             ' The offset uses its own limits. A 0 result here is kept as offset 0 rather than
             ' rejected.
             Temp_freq = Freq_Change_Value(Temp_freq, SFTMaxFreq, SFTMinFreq)
@@ -418,6 +418,8 @@ Partial Public Class Form1
                 Temp_freq = TextBox接收频率.Text - Temp_freq
                 TextBox发射频率.Text = String.Format("{0:000.00000}", Temp_freq)
         End Select
+        ' The direction box's check follows: a TX outside the band falls back to simplex.
+        If ComboBox差频方向.SelectedIndex <> 0 Then ComboBox差频方向_LostFocus(sender, e)
     End Sub
 #End Region
     Private Sub TextBoxPTTID_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)

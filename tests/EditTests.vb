@@ -122,6 +122,13 @@ Public Class EditTests
            End Sub)
         Assert.Equal("174.00000", UI(Function() F.TextBox发射频率.Text))
         Assert.Equal(0, UI(Function() F.ComboBox差频方向.SelectedIndex))
+        ' A lone "." (all the key filter lets through) is out of range: the message, then 144.
+        Post(Sub()
+                 F.TextBox发射频率.Text = "."
+                 Raise(F.TextBox发射频率, "OnLostFocus", EventArgs.Empty)
+             End Sub)
+        Assert.Contains("5K", AnswerMessage())
+        Assert.Equal("144.00000", UI(Function() F.TextBox发射频率.Text))
         ' The encode box checks its own text.
         UI(Sub()
                F.ComboBox亚音频编码.Text = "300"

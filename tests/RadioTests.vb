@@ -37,9 +37,12 @@ Public Class RadioTests
         Cable.Connect(Filled(&HFF))
         FillChannelOne()
         Dates(True, False)
+        ' An emptied option cell (Ctrl+0 in the grid) is written as the list's first item.
+        UI(Sub() F.DataGridView1("Column扰频", 0).Value = DBNull.Value)
         Transfer("写频提示框", Sub() F.写频WToolStripMenuItem.PerformClick())
         Dim Image() As Byte = Cable.Image()
         Assert.Equal(145500000UI, Freq(Image, &H1D50))
+        Assert.Equal(&H30, Image(&H1D50 + 12))
         Assert.Equal("HOME" & New String(Chr(0), 4), Encoding.ASCII.GetString(Image, &H2D50, 8))
         Assert.Equal(publicva.LastProgrammeTime, Encoding.ASCII.GetString(Image, &H20, 16))
         Assert.Equal(publicva.LastProgrammeTime, Encoding.ASCII.GetString(Image, &H1880, 16))
@@ -66,6 +69,13 @@ Public Class RadioTests
     <Fact>
     Public Sub J12_NoRadio_GivesUpWithItsMessageAndClosesThePrompt()
         Cable.Connect(Filled(&HFF))
+        ' The list is refreshed on click: a port gone from before the chosen one keeps the choice.
+        UI(Sub()
+               F.COMToolStripMenuItem.ComboBox.Items.Insert(0, "/dev/ttyUSB9")
+               F.COMToolStripMenuItem.ComboBox.SelectedItem = Cable.Port
+               F.COMToolStripMenuItem.PerformClick()
+           End Sub)
+        Assert.Equal(Cable.Port, UI(Function() F.COMToolStripMenuItem.ComboBox.Text))
         Cable.PowerOff()
         Post(Sub() F.读频RToolStripMenuItem.PerformClick())
         Dim Prompt As 读频提示框 = CType(WaitForm("读频提示框"), 读频提示框)
