@@ -40,9 +40,9 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub Button参数读频_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         publicva.F_Debugging = True
-        publicva.F_WriteParrword = False
+        publicva.F_WritePassword = False
         publicva.F_Debugging_Type = False
-        publicva.F_ReadParrword = False
+        publicva.F_ReadPassword = False
         ' EndEdit commits any cell still being edited, so the dialog sees the last typed value.
         Me.DataGridView1.EndEdit()
         Me.DataGridView2.EndEdit()
@@ -56,9 +56,9 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub Button参数写频_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         publicva.F_Debugging = True
-        publicva.F_WriteParrword = False
+        publicva.F_WritePassword = False
         publicva.F_Debugging_Type = False
-        publicva.F_ReadParrword = False
+        publicva.F_ReadPassword = False
         Me.DataGridView1.EndEdit()
         Me.DataGridView2.EndEdit()
         Me.DataGridView3.EndEdit()
@@ -101,8 +101,8 @@ Partial Public Class Form1
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         publicva.F_Debugging_Type = False
         publicva.F_Debugging = True
-        publicva.F_WriteParrword = False
-        publicva.F_ReadParrword = False
+        publicva.F_WritePassword = False
+        publicva.F_ReadPassword = False
         写频提示框.ShowDialog()
 
     End Sub
@@ -111,16 +111,16 @@ Partial Public Class Form1
 
         publicva.F_Debugging = True
         publicva.F_Debugging_Type = False
-        publicva.F_WriteParrword = False
-        publicva.F_ReadParrword = False
+        publicva.F_WritePassword = False
+        publicva.F_ReadPassword = False
         读频提示框.ShowDialog()
     End Sub
 
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         publicva.F_Debugging_Type = True
         publicva.F_Debugging = False
-        publicva.F_WriteParrword = False
-        publicva.F_ReadParrword = False
+        publicva.F_WritePassword = False
+        publicva.F_ReadPassword = False
         写频提示框.ShowDialog()
 
     End Sub
@@ -128,8 +128,8 @@ Partial Public Class Form1
     Private Sub Button密码修改_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button密码修改.Click
         publicva.F_Debugging_Type = False
         publicva.F_Debugging = False
-        publicva.F_WriteParrword = True
-        publicva.F_ReadParrword = False
+        publicva.F_WritePassword = True
+        publicva.F_ReadPassword = False
         写频提示框.ShowDialog()
 
     End Sub
@@ -137,8 +137,8 @@ Partial Public Class Form1
     Private Sub Button读密码_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button读密码.Click
         publicva.F_Debugging_Type = False
         publicva.F_Debugging = False
-        publicva.F_WriteParrword = False
-        publicva.F_ReadParrword = True
+        publicva.F_WritePassword = False
+        publicva.F_ReadPassword = True
         读频提示框.ShowDialog()
 
     End Sub
@@ -649,24 +649,24 @@ Partial Public Class Form1
 
 
     ''' <summary>
-    ''' Fills ten bytes from Add. Add+1 to Add+9 step evenly in eighths from frist_ad to end_ad. For
+    ''' Fills ten bytes from Add. Add+1 to Add+9 step evenly in eighths from first_ad to end_ad. For
     ''' example, 10 and 50 give 10,10,15,20,25,30,35,40,45,50. Add+0 and Add+9 then get the exact
     ''' end points.
     ''' </summary>
-    Public Sub calculate_ad(ByVal Add As UInt32, ByVal frist_ad As UInt32, ByVal end_ad As UInt32)
+    Public Sub calculate_ad(ByVal Add As UInt32, ByVal first_ad As UInt32, ByVal end_ad As UInt32)
         Dim i As Integer
         ' The two branches keep the UInt32 subtraction non-negative, so a falling range never
         ' wraps around.
-        If end_ad > frist_ad Then
+        If end_ad > first_ad Then
             For i = 0 To 8
-                publicva.Channel_Data_Byte(Add + 1 + i) = (end_ad - frist_ad) * i / 8 + frist_ad
+                publicva.Channel_Data_Byte(Add + 1 + i) = (end_ad - first_ad) * i / 8 + first_ad
             Next
         Else
             For i = 0 To 8
-                publicva.Channel_Data_Byte(Add + 1 + i) = frist_ad - (frist_ad - end_ad) * i / 8
+                publicva.Channel_Data_Byte(Add + 1 + i) = first_ad - (first_ad - end_ad) * i / 8
             Next
         End If
-        publicva.Channel_Data_Byte(Add + 0) = frist_ad
+        publicva.Channel_Data_Byte(Add + 0) = first_ad
         publicva.Channel_Data_Byte(Add + 9) = end_ad
     End Sub
 

@@ -319,12 +319,12 @@ Partial Public Class Form1
 
     Private Sub DataGridView1_CellEndEdit(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellEndEdit
         Dim RowIndex As Integer = DataGridView1.CurrentCell.RowIndex
-        Dim ColoumnIndex As Integer = DataGridView1.CurrentCell.ColumnIndex
+        Dim ColumnIndex As Integer = DataGridView1.CurrentCell.ColumnIndex
         ' An empty receive frequency marks an unused channel, so the whole row is wiped.
         If "" = DataGridView1.Item("Column接收频率", RowIndex).Value Then
             Channel_CLR()
         Else
-            Select Case ColoumnIndex
+            Select Case ColumnIndex
                 Case 0
                     Input_Freq_culi("Column接收频率")
                     ' An empty transmit cell means the row has just been filled in. A valid

@@ -332,8 +332,8 @@ Partial Public Class Form1
         ' over.
         F_Debugging_Type = False
         F_Debugging = False
-        F_WriteParrword = False
-        F_ReadParrword = False
+        F_WritePassword = False
+        F_ReadPassword = False
         读频提示框.ShowDialog()
     End Sub
     Private Sub 关于TCToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 关于TCToolStripMenuItem.Click
@@ -347,8 +347,8 @@ Partial Public Class Form1
         Me.DataGridView3.EndEdit()
         F_Debugging_Type = False
         F_Debugging = False
-        F_WriteParrword = False
-        F_ReadParrword = False
+        F_WritePassword = False
+        F_ReadPassword = False
         写频提示框.ShowDialog()
     End Sub
     Private Sub 新建NToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 新建NToolStripMenuItem.Click

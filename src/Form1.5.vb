@@ -437,7 +437,7 @@ Partial Public Class Form1
     ''' ComStr is only stored in MscommCom, and the port is opened with whatever PortName
     ''' SerialPort1 already has.
     ''' </summary>
-    Public Function RSR232_StartInit(ByVal ComStr As String, ByVal AddressList(,) As UInt32) As Boolean
+    Public Function RS232_StartInit(ByVal ComStr As String, ByVal AddressList(,) As UInt32) As Boolean
         Dim ZZ As UInt32
         Try
             ' A port that is already open is treated like one that failed to open: a warning is
@@ -461,14 +461,14 @@ Partial Public Class Form1
             End If
             Return (False)
         End Try
-        F_RSR232_End = False
-        RSR232Time = 30
+        F_RS232_End = False
+        RS232Time = 30
         MSCommReconnectionCount = 0
         COM_Count = 0
-        RSR232Stact = 0
+        RS232State = 0
         MscommCom = ComStr
-        Rsr232Received_JS = 1
-        Rsr232ReceivedBuffe_Index = 0
+        Rs232Received_JS = 1
+        Rs232ReceivedBuffer_Index = 0
         Rw_EEPROM_Add_Length_ListIndex = 0
         ' Each row of AddressList is (start address, length), and the count is the row count, so
         ' an n-row table gives n. Rw_EEPROM_Add_Length_List must have at least that many rows.
@@ -480,7 +480,7 @@ Partial Public Class Form1
         ' Session state and the address table are all set before Timer1 starts and before the
         ' start byte is sent.
         Timer1.Enabled = True
-        Get_Parrword()
+        Get_Password()
         UART_Send_COM_START()
         Return True
 
@@ -489,16 +489,16 @@ Partial Public Class Form1
         ' With DiscardNull set, 0x00 bytes arriving on the port are dropped before they reach the
         ' receive buffer.
         SerialPort1.DiscardNull = True
-        Rsr232SendBuffe(0) = &HA7
-        SerialPort1.Write(Rsr232SendBuffe, 0, 1)
+        Rs232SendBuffer(0) = &HA7
+        SerialPort1.Write(Rs232SendBuffer, 0, 1)
     End Sub
-    Public Sub RSR232_Exit()
+    Public Sub RS232_Exit()
         ' Timer1 is stopped first, so no tick runs against the port while it is being closed.
         Timer1.Enabled = False
-        F_RSR232_End = True
-        RSR232Time = 0
+        F_RS232_End = True
+        RS232Time = 0
         ChangeCOM_CNT = 0
-        Rsr232Received_JS = 1
+        Rs232Received_JS = 1
         SerialPort1.DiscardNull = True
         If SerialPort1.IsOpen Then
             ' Sleep blocks the UI thread for 500 ms before the port is closed, and DoEvents then
@@ -520,39 +520,39 @@ Partial Public Class Form1
         Next
         Return BCC
     End Function
-    Public Sub RSR232_SendCom(ByVal CloseCom As Byte)
+    Public Sub RS232_SendCom(ByVal CloseCom As Byte)
         ' Bytes 1 and 2 are not set here, so they keep whatever the previous frame left in the
         ' buffer. They are still included in the checksum.
-        Rsr232SendBuffe(0) = &H53
+        Rs232SendBuffer(0) = &H53
 
-        Rsr232SendBuffe(3) = 1
-        Rsr232SendBuffe(4) = CloseCom
-        Rsr232SendBuffe(5) = Get_XOR(Rsr232SendBuffe, 5)
-        SerialPort1.Write(Rsr232SendBuffe, 0, 6)
+        Rs232SendBuffer(3) = 1
+        Rs232SendBuffer(4) = CloseCom
+        Rs232SendBuffer(5) = Get_XOR(Rs232SendBuffer, 5)
+        SerialPort1.Write(Rs232SendBuffer, 0, 6)
     End Sub
     Public Sub Tx_WriteDataCOM_Frame()
         'TX: {0x55,0xAA,0x00,0xa6,0x00,0x20,0x01,0xb0,0xf5}
         '[D0] [D1 D2] LEN[D3] [D4..] BCC
 
-        Rsr232SendBuffe(0) = &H55 '写数据为0x55,读数据为0x52,关闭串口0x53
+        Rs232SendBuffer(0) = &H55 '写数据为0x55,读数据为0x52,关闭串口0x53
         ' The 16-bit EEPROM address goes high byte first. Example: address 500 gives 500 \ 256 = 1
         ' and 500 Mod 256 = 244 (0xF4).
-        Rsr232SendBuffe(1) = Rw_EEPROM_Add_Length_List(Rw_EEPROM_Add_Length_ListIndex, 0) \ 256
-        Rsr232SendBuffe(2) = Rw_EEPROM_Add_Length_List(Rw_EEPROM_Add_Length_ListIndex, 0) Mod 256
+        Rs232SendBuffer(1) = Rw_EEPROM_Add_Length_List(Rw_EEPROM_Add_Length_ListIndex, 0) \ 256
+        Rs232SendBuffer(2) = Rw_EEPROM_Add_Length_List(Rw_EEPROM_Add_Length_ListIndex, 0) Mod 256
         ' The length byte limits one frame to 255 data bytes, so the list value must fit in a
         ' byte. Channel_Data_Byte must cover address + length, and the send buffer must hold
         ' length + 5 bytes.
-        Rsr232SendBuffe(3) = Rw_EEPROM_Add_Length_List(Rw_EEPROM_Add_Length_ListIndex, 1)
-        For m As UInt32 = 0 To Rsr232SendBuffe(3) - 1
-            Rsr232SendBuffe(m + 4) = Channel_Data_Byte(Rw_EEPROM_Add_Length_List(Rw_EEPROM_Add_Length_ListIndex, 0) + m)
+        Rs232SendBuffer(3) = Rw_EEPROM_Add_Length_List(Rw_EEPROM_Add_Length_ListIndex, 1)
+        For m As UInt32 = 0 To Rs232SendBuffer(3) - 1
+            Rs232SendBuffer(m + 4) = Channel_Data_Byte(Rw_EEPROM_Add_Length_List(Rw_EEPROM_Add_Length_ListIndex, 0) + m)
         Next
         ' The checksum sits right after the data and covers the command, both address bytes, the
         ' length and the data. Example: length 32 puts the data at 4..35 and the checksum at 36,
         ' and 37 bytes are sent.
-        Rsr232SendBuffe(Rsr232SendBuffe(3) + 4) = Get_XOR(Rsr232SendBuffe, Rsr232SendBuffe(3) + 4)  'Rsr232SendBuffe(3)+4 = LEN
+        Rs232SendBuffer(Rs232SendBuffer(3) + 4) = Get_XOR(Rs232SendBuffer, Rs232SendBuffer(3) + 4)  'Rs232SendBuffer(3)+4 = LEN
 
-        SerialPort1.Write(Rsr232SendBuffe, 0, Rsr232SendBuffe(3) + 4 + 1)
-        Rsr232Received_JS = 1
+        SerialPort1.Write(Rs232SendBuffer, 0, Rs232SendBuffer(3) + 4 + 1)
+        Rs232Received_JS = 1
     End Sub
     ''' <summary>
     ''' Copies a received data frame into Channel_Data_Byte at the address of the current list
@@ -560,8 +560,8 @@ Partial Public Class Form1
     ''' the payload starts at index 4. The checksum is not checked here.
     ''' </summary>
     Public Sub WriteDataToPC_EEPROM_Byte()
-        For L As UInt32 = 0 To Rsr232ReceivedBuffe(3) - 1
-            Channel_Data_Byte(Rw_EEPROM_Add_Length_List(Rw_EEPROM_Add_Length_ListIndex, 0) + L) = Rsr232ReceivedBuffe(4 + L)
+        For L As UInt32 = 0 To Rs232ReceivedBuffer(3) - 1
+            Channel_Data_Byte(Rw_EEPROM_Add_Length_List(Rw_EEPROM_Add_Length_ListIndex, 0) + L) = Rs232ReceivedBuffer(4 + L)
         Next
     End Sub
     ''' <summary>
@@ -573,13 +573,13 @@ Partial Public Class Form1
         'TX: {0x52,0xAB,0x00,0x20,0x24}
         'Rw_EEPROM_Add_Length_List(begin,length)
 
-        Rsr232SendBuffe(0) = &H52 '写数据为0x55,读数据为0x52,关闭串口0x53
-        Rsr232SendBuffe(1) = Rw_EEPROM_Add_Length_List(Rw_EEPROM_Add_Length_ListIndex, 0) \ 256
-        Rsr232SendBuffe(2) = Rw_EEPROM_Add_Length_List(Rw_EEPROM_Add_Length_ListIndex, 0) Mod 256
-        Rsr232SendBuffe(3) = Rw_EEPROM_Add_Length_List(Rw_EEPROM_Add_Length_ListIndex, 1)
-        Rsr232SendBuffe(4) = Get_XOR(Rsr232SendBuffe, 4)
-        SerialPort1.Write(Rsr232SendBuffe, 0, 5)
-        Rsr232Received_JS = 1
+        Rs232SendBuffer(0) = &H52 '写数据为0x55,读数据为0x52,关闭串口0x53
+        Rs232SendBuffer(1) = Rw_EEPROM_Add_Length_List(Rw_EEPROM_Add_Length_ListIndex, 0) \ 256
+        Rs232SendBuffer(2) = Rw_EEPROM_Add_Length_List(Rw_EEPROM_Add_Length_ListIndex, 0) Mod 256
+        Rs232SendBuffer(3) = Rw_EEPROM_Add_Length_List(Rw_EEPROM_Add_Length_ListIndex, 1)
+        Rs232SendBuffer(4) = Get_XOR(Rs232SendBuffer, 4)
+        SerialPort1.Write(Rs232SendBuffer, 0, 5)
+        Rs232Received_JS = 1
     End Sub
 
 

@@ -7,49 +7,49 @@ Partial Public Class Form1
         Dim Temp_Data As Byte
         Dim Temp_char As Byte
 
-        If F_RSR232_End = True Then
+        If F_RS232_End = True Then
             Exit Sub
         End If
 
         ' Nothing is read until the full expected count is buffered; a later DataReceived event
         ' retries.
-        If Me.SerialPort1.BytesToRead < Rsr232Received_JS Then
+        If Me.SerialPort1.BytesToRead < Rs232Received_JS Then
             Exit Sub
         End If
 
-        SerialPort1.Read(Rsr232ReceivedBuffe, Rsr232ReceivedBuffe_Index, Rsr232Received_JS)
+        SerialPort1.Read(Rs232ReceivedBuffer, Rs232ReceivedBuffer_Index, Rs232Received_JS)
 
-        Select Case RSR232Stact
+        Select Case RS232State
             Case 0
-                If (Rsr232ReceivedBuffe(0) = &HA2) Then
-                    RSR232Time = 300
+                If (Rs232ReceivedBuffer(0) = &HA2) Then
+                    RS232Time = 300
                     ChangeCOM_CNT = 0
-                    RSR232Stact = 1
-                    Rsr232Received_JS = 18
+                    RS232State = 1
+                    Rs232Received_JS = 18
                     ' DiscardNull stays off so that 00 bytes inside frames are not dropped, which
                     ' would shift every later byte.
                     Me.SerialPort1.DiscardNull = False
 
                     ' Sends three password bytes plus a check byte from Get_XOR over those three.
-                    Rsr232SendBuffe(0) = Parrword_Byte_Tab(0)
-                    Rsr232SendBuffe(1) = Parrword_Byte_Tab(1)
-                    Rsr232SendBuffe(2) = Parrword_Byte_Tab(2)
-                    Rsr232SendBuffe(3) = Get_XOR(Rsr232SendBuffe, 3)
-                    SerialPort1.Write(Rsr232SendBuffe, 0, 4)
-                ElseIf (Rsr232ReceivedBuffe(0) = &HA1) Then
+                    Rs232SendBuffer(0) = Password_Byte_Tab(0)
+                    Rs232SendBuffer(1) = Password_Byte_Tab(1)
+                    Rs232SendBuffer(2) = Password_Byte_Tab(2)
+                    Rs232SendBuffer(3) = Get_XOR(Rs232SendBuffer, 3)
+                    SerialPort1.Write(Rs232SendBuffer, 0, 4)
+                ElseIf (Rs232ReceivedBuffer(0) = &HA1) Then
                     ChangeCOM_CNT = 0
-                    Rsr232Received_JS = 1
+                    Rs232Received_JS = 1
                     UART_Send_COM_START()
                 End If
             Case 1
-                If (Rsr232ReceivedBuffe(0) = &HA2) Then
-                    RSR232Time = 300
-                    RSR232Stact = 2
+                If (Rs232ReceivedBuffer(0) = &HA2) Then
+                    RS232Time = 300
+                    RS232State = 2
                     Me.SerialPort1.DiscardNull = False
                     Select Case MscommCom
-                        Case "Write", "Write_DebugP", "Write_All", "Write_Parrword"
+                        Case "Write", "Write_DebugP", "Write_All", "Write_Password"
                             Tx_WriteDataCOM_Frame()
-                        Case "Read", "Read_DebugP", "Read_Parrword"
+                        Case "Read", "Read_DebugP", "Read_Password"
                             Tx_ReadDataCOM_Frame()
                     End Select
                 Else
@@ -61,23 +61,23 @@ Partial Public Class Form1
                             MsgBox("写频密码错误，请重输或检测线路!!!", MsgBoxStyle.Exclamation, Type)
                     End Select
 
-                    RSR232Stact = 4
+                    RS232State = 4
                 End If
             Case 2
                 Me.SerialPort1.DiscardNull = False
                 Select Case MscommCom
-                    Case "Write", "Write_DebugP", "Write_All", "Write_Parrword"
-                        Select Case Rsr232ReceivedBuffe(0)
+                    Case "Write", "Write_DebugP", "Write_All", "Write_Password"
+                        Select Case Rs232ReceivedBuffer(0)
                             Case &HA2
-                                RSR232Time = 300
+                                RS232Time = 300
                                 ' Each &HA2 acknowledges one block. The next frame is built only
                                 ' after the index advances.
                                 Rw_EEPROM_Add_Length_ListIndex = Rw_EEPROM_Add_Length_ListIndex + 1
                                 If (Rw_EEPROM_Add_Length_ListIndex >= Rw_EEPROM_Add_Length_ListSum) Then
-                                    RSR232Stact = 3
-                                    RSR232_Wait = 0
-                                    Rsr232Received_JS = 1
-                                    RSR232_SendCom(1)
+                                    RS232State = 3
+                                    RS232_Wait = 0
+                                    Rs232Received_JS = 1
+                                    RS232_SendCom(1)
                                 Else
                                     Tx_WriteDataCOM_Frame()
                                 End If
@@ -85,34 +85,34 @@ Partial Public Class Form1
                                 ' &HA1 asks for the same frame again. Its length is byte 3 plus 4
                                 ' header bytes plus 1 trailing byte, so with 16 in byte 3, 21
                                 ' bytes are resent.
-                                Me.SerialPort1.Write(Rsr232SendBuffe, 0, Rsr232SendBuffe(3) + 4 + 1)
+                                Me.SerialPort1.Write(Rs232SendBuffer, 0, Rs232SendBuffer(3) + 4 + 1)
                         End Select
-                    Case "Read", "Read_DebugP", "Read_Parrword"
-                        Temp_char = Rsr232ReceivedBuffe(0)
+                    Case "Read", "Read_DebugP", "Read_Password"
+                        Temp_char = Rs232ReceivedBuffer(0)
                         Select Case Temp_char
                             Case &H55 ' 'U'
-                                RSR232Time = 300
+                                RS232Time = 300
                                 ' A read reply arrives in two parts: first the single 'U' byte,
                                 ' then byte 3 of the request plus 4 more bytes. Reading resumes at
                                 ' index 1, so the 'U' stays at index 0 and the second part also
                                 ' lands in this case, taking the Else branch.
-                                If (Rsr232Received_JS = 1) Then
-                                    Rsr232Received_JS = Rsr232SendBuffe(3) + 4
-                                    Rsr232ReceivedBuffe_Index = 1
+                                If (Rs232Received_JS = 1) Then
+                                    Rs232Received_JS = Rs232SendBuffer(3) + 4
+                                    Rs232ReceivedBuffer_Index = 1
                                 Else
-                                    Rsr232ReceivedBuffe_Index = 0
+                                    Rs232ReceivedBuffer_Index = 0
                                     WriteDataToPC_EEPROM_Byte()
                                     Rw_EEPROM_Add_Length_ListIndex = Rw_EEPROM_Add_Length_ListIndex + 1
                                     If (Rw_EEPROM_Add_Length_ListIndex >= Rw_EEPROM_Add_Length_ListSum) Then
-                                        RSR232_Wait = 0
-                                        RSR232Stact = 3
-                                        RSR232_SendCom(0)
+                                        RS232_Wait = 0
+                                        RS232State = 3
+                                        RS232_SendCom(0)
                                     Else
                                         Tx_ReadDataCOM_Frame()
                                     End If
                                 End If
                             Case &HA1
-                                Me.SerialPort1.Write(Rsr232SendBuffe, 0, 5)
+                                Me.SerialPort1.Write(Rs232SendBuffer, 0, 5)
                         End Select
 
                 End Select
@@ -324,24 +324,24 @@ Partial Public Class Form1
     End Function
 
 
-    Public Sub Get_Parrword()
+    Public Sub Get_Password()
         Dim I As Integer
         Dim TextBoxChar As Byte()
 
 
-        If F_ReadParrword = True Then
-            Parrword_Byte_Tab(0) = &H35
-            Parrword_Byte_Tab(1) = &H32
-            Parrword_Byte_Tab(2) = &H30
+        If F_ReadPassword = True Then
+            Password_Byte_Tab(0) = &H35
+            Password_Byte_Tab(1) = &H32
+            Password_Byte_Tab(2) = &H30
         Else
             ' Takes the first three bytes in the system default code page. A shorter text is
             ' padded with &HFF, and extra characters are ignored.
             TextBoxChar = System.Text.Encoding.Default.GetBytes(TextBox写频密码.Text.ToString())
             For I = 0 To 2 Step 1
                 If I > UBound(TextBoxChar) Then
-                    Parrword_Byte_Tab(I) = &HFF
+                    Password_Byte_Tab(I) = &HFF
                 Else
-                    Parrword_Byte_Tab(I) = TextBoxChar(I)
+                    Password_Byte_Tab(I) = TextBoxChar(I)
                 End If
             Next
         End If

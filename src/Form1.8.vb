@@ -10,7 +10,7 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' Decodes the memory image in Channel_Data_Byte into the form, in one of three modes.
-    ''' F_ReadParrword shows only the password and returns at once. F_Debugging shows the
+    ''' F_ReadPassword shows only the password and returns at once. F_Debugging shows the
     ''' calibration tables. Any other state shows user settings and the channel table.
     ''' </summary>
     Public Sub Channel_Data_Read()
@@ -29,7 +29,7 @@ Partial Public Class Form1
         Dim TXT As TextBox
         ' Only three bytes at &HAC are copied into the 8-byte buffer. Bytes 3..7 stay zero, and
         ' since the result is not trimmed, the text holds all eight characters.
-        If F_ReadParrword Then
+        If F_ReadPassword Then
             Y = &HAC
             j = 0
             For j = 0 To 2

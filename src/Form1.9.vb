@@ -4,32 +4,32 @@ Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
-        Select Case RSR232Stact
+        Select Case RS232State
             Case 3
-                RSR232_Wait = RSR232_Wait + 1
+                RS232_Wait = RS232_Wait + 1
                 ' After the sixth tick in state 3 the session closes. Channel_Data_Read runs only
-                ' for read commands, and only after RSR232_Exit.
-                If RSR232_Wait > 5 Then
-                    RSR232_Wait = 0
+                ' for read commands, and only after RS232_Exit.
+                If RS232_Wait > 5 Then
+                    RS232_Wait = 0
                     Select Case MscommCom
-                        Case "Write", "Write_DebugP", "Write_All", "Write_Parrword"
-                            RSR232_Exit()
-                        Case "Read", "Read_DebugP", "Read_Parrword"
-                            RSR232_Exit()
+                        Case "Write", "Write_DebugP", "Write_All", "Write_Password"
+                            RS232_Exit()
+                        Case "Read", "Read_DebugP", "Read_Password"
+                            RS232_Exit()
                             Channel_Data_Read()
                     End Select
                 End If
             ' State 4 closes the session on the next tick without waiting.
             Case 4
-                RSR232_Exit()
+                RS232_Exit()
         End Select
-        If RSR232Time <> 0 Then
-            RSR232Time = RSR232Time - 1
-            If RSR232Time = 0 Then
+        If RS232Time <> 0 Then
+            RS232Time = RS232Time - 1
+            If RS232Time = 0 Then
                 ' A timeout in state 0 means the radio never answered the start command, so it is
                 ' retried. In any other state the link dropped during a transfer, and the session
                 ' ends with a message.
-                If RSR232Stact = 0 Then
+                If RS232State = 0 Then
                     MSCommReconnectionCount = MSCommReconnectionCount + 1
                     ' Five unanswered attempts on one port move the search to the next listed
                     ' port. Fewer attempts retry the same port with a fresh 30-tick timeout.
@@ -46,7 +46,7 @@ Partial Public Class Form1
                                 Case "zh-CHS"
                                     MsgBox("传输中断请检测线路连接后重试!!!", MsgBoxStyle.Exclamation, Type)
                             End Select
-                            RSR232_Exit()
+                            RS232_Exit()
                         Else
                             SerialPort1.DiscardNull = True
                             If SerialPort1.IsOpen Then
@@ -63,14 +63,14 @@ Partial Public Class Form1
                             COMToolStripMenuItem.ComboBox.SelectedIndex = COM_SelectIndex
                             ToolStripStatusLabel端口.Text = COMToolStripMenuItem.ComboBox.Text
                             SerialPort1.PortName = COMToolStripMenuItem.ComboBox.Text.ToString
-                            RSR232Time = 30
+                            RS232Time = 30
                             SerialPort1.Open()
                             ' Reset after opening so the new port gets its own five attempts.
                             MSCommReconnectionCount = 0
                             UART_Send_COM_START()
                         End If
                     Else
-                        RSR232Time = 30
+                        RS232Time = 30
                         UART_Send_COM_START()
                     End If
                 Else
@@ -80,7 +80,7 @@ Partial Public Class Form1
                         Case "zh-CHS"
                             MsgBox("传输中断请检测线路连接后重试!!!", MsgBoxStyle.Exclamation, Type)
                     End Select
-                    RSR232_Exit()
+                    RS232_Exit()
                 End If
             End If
         End If
@@ -142,15 +142,15 @@ Partial Public Class Form1
         Call TabControl1_SelectedIndexChanged(sender, e)
         TabPage6.Parent = Nothing
     End Sub
-    Private Shared Sub ApplyResouce(ByVal control As Control, ByVal res As ComponentResourceManager)
+    Private Shared Sub ApplyResource(ByVal control As Control, ByVal res As ComponentResourceManager)
         Dim i As Integer = 0
         Dim count As Integer
         For Each c As Control In control.Controls
             res.ApplyResources(c, c.Name)
-            ApplyResouce(c, res)
+            ApplyResource(c, res)
             ' ToolStrip items are not child controls, so a separate pass localizes them.
             If (TypeOf c Is ToolStrip) Then
-                ApplyResouce(TryCast(c, ToolStrip), res)
+                ApplyResource(TryCast(c, ToolStrip), res)
             End If
             If (TypeOf c Is ComboBox) Then
                 Dim cb As ComboBox = TryCast(c, ComboBox)
@@ -181,10 +181,10 @@ Partial Public Class Form1
     ''' <summary>
     ''' Iterates through all ToolStripItems in the passed-in toolstrip and applies the resource to it
     ''' </summary>
-    Private Shared Sub ApplyResouce(ByVal toolstrip As ToolStrip, ByVal resources As ComponentResourceManager)
+    Private Shared Sub ApplyResource(ByVal toolstrip As ToolStrip, ByVal resources As ComponentResourceManager)
         If (toolstrip.Items.Count > 0) Then
             For Each item As ToolStripItem In toolstrip.Items
-                ApplyResouce(item, resources)
+                ApplyResource(item, resources)
             Next
         End If
     End Sub
@@ -192,13 +192,13 @@ Partial Public Class Form1
     ''' <summary>
     ''' Applies the resource to the passed-in toolstrip item
     ''' </summary>
-    Private Shared Sub ApplyResouce(ByVal item As ToolStripItem, ByVal resources As ComponentResourceManager)
+    Private Shared Sub ApplyResource(ByVal item As ToolStripItem, ByVal resources As ComponentResourceManager)
         resources.ApplyResources(item, item.Name)
         If (item.GetType().IsSubclassOf(GetType(ToolStripDropDownItem))) Then
             Dim menu As ToolStripDropDownItem = TryCast(item, ToolStripDropDownItem)
             If (menu.DropDownItems.Count > 0) Then
                 For Each subItem As ToolStripItem In menu.DropDownItems
-                    ApplyResouce(subItem, resources)
+                    ApplyResource(subItem, resources)
                 Next
             End If
         End If
@@ -220,7 +220,7 @@ Partial Public Class Form1
         Dim resources As New ComponentResourceManager(GetType(Form1))
         Cursor.Current = Cursors.WaitCursor
         resources.ApplyResources(Me, "$this")
-        Call ApplyResouce(Me, resources)
+        Call ApplyResource(Me, resources)
         Column发射功率.Items.Clear()
         Select Case Language
             Case "zh-CHS"
@@ -283,15 +283,15 @@ Partial Public Class Form1
 
         resources = New ComponentResourceManager(GetType(读频提示框))
         resources.ApplyResources(读频提示框, "$this")
-        Call ApplyResouce(读频提示框, resources)
+        Call ApplyResource(读频提示框, resources)
 
         resources = New ComponentResourceManager(GetType(写频提示框))
         resources.ApplyResources(写频提示框, "$this")
-        Call ApplyResouce(写频提示框, resources)
+        Call ApplyResource(写频提示框, resources)
 
         resources = New ComponentResourceManager(GetType(AboutBox关于))
         resources.ApplyResources(AboutBox关于, "$this")
-        Call ApplyResouce(AboutBox关于, resources)
+        Call ApplyResource(AboutBox关于, resources)
         ' The version placeholders {0} to {3} come back with each ApplyResources, so the text is
         ' formatted only after it.
         AboutBox关于.LabelVersion.Text = String.Format(AboutBox关于.LabelVersion.Text, My.Application.Info.Version.Major, _

@@ -10,30 +10,30 @@ Partial Module publicva
         Type = "TC-275"
 
         ' A frame is the command, two address bytes, the length, up to 255 data bytes and the XOR.
-        ReDim Rsr232SendBuffe(255 + 5)
-        ReDim Rsr232ReceivedBuffe(255 + 5)
+        ReDim Rs232SendBuffer(255 + 5)
+        ReDim Rs232ReceivedBuffer(255 + 5)
         ReDim Channel_Data_Byte(C_DataTABSum)
-        ReDim Parrword_Byte_Tab(2)
+        ReDim Password_Byte_Tab(2)
         ' GetMusicTAB writes up to index 2 * notes + 3, and the longest tune (Melody3) has 24 notes.
         ReDim Temp_TAB(51)
         DTMF_Disp_TBL = New String() {"0", "1", "2", "3", "4", "5", "6", "7", "8", "9", "A", "B", "C", "D", "*", "#"}
 
-        WR_Parrword_EEPROM_Add_Lendgth_List = New UInt32(,) {{C_ParrwordAddress, 3}}
-        WR_DebugP_EEPROM_Add_Lendgth_List = Add_Length_List(New UInt32() {&H20, &H2F, &H80, &H5FF, &H1850, &H188F}, New UInt32() {})
+        WR_Password_EEPROM_Add_Length_List = New UInt32(,) {{C_PasswordAddress, 3}}
+        WR_DebugP_EEPROM_Add_Length_List = Add_Length_List(New UInt32() {&H20, &H2F, &H80, &H5FF, &H1850, &H188F}, New UInt32() {})
 
         Dim CHMsg() As UInt32 = New UInt32() {&H20, &H3F, &H1870, &H3B8F}
-        WR_CHMsg_EEPROM_Add_Lendgth_List = Add_Length_List(CHMsg, New UInt32() {})
-        WR_CHMsg_EEPROM_Add_Lendgth_List_Production = Add_Length_List(CHMsg, New UInt32() {&H1870})
-        WR_CHMsg_EEPROM_Add_Lendgth_List_factory = Add_Length_List(CHMsg, New UInt32() {&H20})
-        WR_CHMsg_EEPROM_Add_Lendgth_List_none = Add_Length_List(CHMsg, New UInt32() {&H20, &H1870})
+        WR_CHMsg_EEPROM_Add_Length_List = Add_Length_List(CHMsg, New UInt32() {})
+        WR_CHMsg_EEPROM_Add_Length_List_Production = Add_Length_List(CHMsg, New UInt32() {&H1870})
+        WR_CHMsg_EEPROM_Add_Length_List_factory = Add_Length_List(CHMsg, New UInt32() {&H20})
+        WR_CHMsg_EEPROM_Add_Length_List_none = Add_Length_List(CHMsg, New UInt32() {&H20, &H1870})
 
         ' The whole radio, less the password block at &HA0.
         Dim EEPROM() As UInt32 = New UInt32() {&H0, &H3FFF}
-        WR_EEPROM_Add_Lendgth_List = Add_Length_List(EEPROM, New UInt32() {&HA0})
-        WR_EEPROM_Add_Lendgth_List_Production = Add_Length_List(EEPROM, New UInt32() {&HA0, &H1870})
-        WR_EEPROM_Add_Lendgth_List_factory = Add_Length_List(EEPROM, New UInt32() {&HA0, &H20})
-        WR_EEPROM_Add_Lendgth_List_none = Add_Length_List(EEPROM, New UInt32() {&HA0, &H20, &H1870})
-        ReDim Rw_EEPROM_Add_Length_List(UBound(WR_EEPROM_Add_Lendgth_List), 1)
+        WR_EEPROM_Add_Length_List = Add_Length_List(EEPROM, New UInt32() {&HA0})
+        WR_EEPROM_Add_Length_List_Production = Add_Length_List(EEPROM, New UInt32() {&HA0, &H1870})
+        WR_EEPROM_Add_Length_List_factory = Add_Length_List(EEPROM, New UInt32() {&HA0, &H20})
+        WR_EEPROM_Add_Length_List_none = Add_Length_List(EEPROM, New UInt32() {&HA0, &H20, &H1870})
+        ReDim Rw_EEPROM_Add_Length_List(UBound(WR_EEPROM_Add_Length_List), 1)
 
         Application.EnableVisualStyles()
         Application.SetCompatibleTextRenderingDefault(False)

@@ -9,7 +9,7 @@ Partial Module publicva
     ''' Each command value is at most &amp;HFF, so it fits in one byte despite the Integer type.
     ''' </summary>
     Public Const C_UART_COM_START As Integer = &HA7
-    Public Const C_UART_COM_TURE As Integer = &HA2
+    Public Const C_UART_COM_TRUE As Integer = &HA2
     Public Const C_UART_COM_ERROR As Integer = &HA1
     Public Const C_UART_COM_WRITEDATA As Integer = &H55
     Public Const C_UART_COM_READDATA As Integer = &H52
@@ -25,7 +25,7 @@ Partial Module publicva
 
     Public Const C_UART_RWDATALength As Byte = 16
     Public Const C_UART_TIMEOUT As Integer = 300
-    Public Const C_ParrwordAddress As Integer = &HAC
+    Public Const C_PasswordAddress As Integer = &HAC
     ''' <summary>
     ''' C_CHAddress minus C_FRAddress is &amp;H10 (16), C_CHNameAddress minus C_CHAddress is
     ''' &amp;H1000 (4096), C_CHAniIdAddress minus C_CHNameAddress is &amp;H800 (2048); all stay
@@ -45,41 +45,41 @@ Partial Module publicva
     ''' <summary>
     ''' Arrays below are Nothing until allocated; indexing earlier throws NullReferenceException.
     ''' </summary>
-    Public Parrword_I2CAddress_TAB() As Integer
+    Public Password_I2CAddress_TAB() As Integer
 
     Public ASCII_TAB() As String
     Public DTMF_Disp_TBL() As String
     Public Language As String
     Public Type As String
-    Public F_COM_TrueOrFlase As Boolean
-    Public F_RSR232_EndOver As Boolean
+    Public F_COM_TrueOrFalse As Boolean
+    Public F_RS232_EndOver As Boolean
 
-    Public RSR232_Wait As Integer
+    Public RS232_Wait As Integer
     Public F_None As Boolean
     Public Channel_Tabl As String
 
-    Public Rsr232ReceivedBuffe() As Byte
-    Public Rsr232SendBuffe() As Byte
-    Public RSR232Stact As Integer
-    Public Rsr232Received_JS As Integer
+    Public Rs232ReceivedBuffer() As Byte
+    Public Rs232SendBuffer() As Byte
+    Public RS232State As Integer
+    Public Rs232Received_JS As Integer
 
-    Public RSR232Time As Integer
+    Public RS232Time As Integer
     Public MSCommReconnectionCount As UInt32
     Public MscommCom As String
-    Public F_RSR232_End As Boolean
+    Public F_RS232_End As Boolean
     ''' <summary>
     ''' Subtracting below zero in these UInt32 fields throws OverflowException under default checks.
     ''' </summary>
     Public Rw_EEPROM_Add_Length_ListIndex As UInt32
     Public Rw_EEPROM_Add_Length_ListSum As UInt32
     Public Rw_EEPROM_Add_Length_List(,) As UInt32
-    Public Rsr232ReceivedBuffe_Index As Integer
+    Public Rs232ReceivedBuffer_Index As Integer
     Public DataTAB_Index As Integer
-    Public rsr232Add_index As Integer
+    Public rs232Add_index As Integer
     Public ChannelNo As Integer
     Public JianDouValue As Integer
     Public Channel_Data_Byte() As Byte
-    Public Parrword_Byte_Tab() As Byte
+    Public Password_Byte_Tab() As Byte
     Public TX_Alert_Time() As Byte
     Public RX_Alert_Time() As Byte
 
@@ -89,8 +89,8 @@ Partial Module publicva
     Public F_Debugging As Boolean
     Public F_Debugging_Type As Boolean
 
-    Public F_WriteParrword As Boolean
-    Public F_ReadParrword As Boolean
+    Public F_WritePassword As Boolean
+    Public F_ReadPassword As Boolean
 
     Public F_ReadSerialNo As Boolean
     Public Temp_TAB() As Integer
@@ -104,16 +104,16 @@ Partial Module publicva
     Public CHNameColumnIndex As UInt32
     Public LastProgrammeTime As String
 
-    Public WR_CHMsg_EEPROM_Add_Lendgth_List(,) As UInt32
-    Public WR_CHMsg_EEPROM_Add_Lendgth_List_Production(,) As UInt32
-    Public WR_CHMsg_EEPROM_Add_Lendgth_List_factory(,) As UInt32
-    Public WR_CHMsg_EEPROM_Add_Lendgth_List_none(,) As UInt32
-    Public WR_EEPROM_Add_Lendgth_List(,) As UInt32
-    Public WR_EEPROM_Add_Lendgth_List_Production(,) As UInt32
-    Public WR_EEPROM_Add_Lendgth_List_factory(,) As UInt32
-    Public WR_EEPROM_Add_Lendgth_List_none(,) As UInt32
+    Public WR_CHMsg_EEPROM_Add_Length_List(,) As UInt32
+    Public WR_CHMsg_EEPROM_Add_Length_List_Production(,) As UInt32
+    Public WR_CHMsg_EEPROM_Add_Length_List_factory(,) As UInt32
+    Public WR_CHMsg_EEPROM_Add_Length_List_none(,) As UInt32
+    Public WR_EEPROM_Add_Length_List(,) As UInt32
+    Public WR_EEPROM_Add_Length_List_Production(,) As UInt32
+    Public WR_EEPROM_Add_Length_List_factory(,) As UInt32
+    Public WR_EEPROM_Add_Length_List_none(,) As UInt32
 
-    Public WR_DebugP_EEPROM_Add_Lendgth_List(,) As UInt32
-    Public WR_Parrword_EEPROM_Add_Lendgth_List(,) As UInt32
+    Public WR_DebugP_EEPROM_Add_Length_List(,) As UInt32
+    Public WR_Password_EEPROM_Add_Length_List(,) As UInt32
 
 End Module

@@ -56,7 +56,7 @@ Public Module Cable
         Return Bytes
     End Function
 
-    ''' <summary>Waits until the prompt has closed and RSR232_Exit has closed the port after it.</summary>
+    ''' <summary>Waits until the prompt has closed and RS232_Exit has closed the port after it.</summary>
     Public Sub Closed(ByVal Prompt As String)
         Wait(Function() FindForm(Prompt) Is Nothing AndAlso Not UI(Function() App.Main.SerialPort1.IsOpen), 60)
     End Sub
