@@ -486,7 +486,7 @@ Partial Public Class Form1
         a = 0
         ' The start frequency is the range minimum. Text that is not a number throws here.
         US = Me.TextBoxMinFreqRang.Text
-        For a = 0 To 198
+        For a = 0 To CHSUM - 1
             If a < 80 Then
                 ' Five decimals hide the rounding that builds up from adding 0.0125 again and
                 ' again. For example, 245.0125 shows as "245.01250".

@@ -489,7 +489,7 @@ Partial Public Class Form1
         ' With DiscardNull set, 0x00 bytes arriving on the port are dropped before they reach the
         ' receive buffer.
         SerialPort1.DiscardNull = True
-        Rs232SendBuffer(0) = &HA7
+        Rs232SendBuffer(0) = C_UART_COM_START
         SerialPort1.Write(Rs232SendBuffer, 0, 1)
     End Sub
     Public Sub RS232_Exit()
@@ -523,7 +523,7 @@ Partial Public Class Form1
     Public Sub RS232_SendCom(ByVal CloseCom As Byte)
         ' Bytes 1 and 2 are not set here, so they keep whatever the previous frame left in the
         ' buffer. They are still included in the checksum.
-        Rs232SendBuffer(0) = &H53
+        Rs232SendBuffer(0) = C_UART_COM_CLOSE
 
         Rs232SendBuffer(3) = 1
         Rs232SendBuffer(4) = CloseCom
@@ -534,7 +534,7 @@ Partial Public Class Form1
         'TX: {0x55,0xAA,0x00,0xa6,0x00,0x20,0x01,0xb0,0xf5}
         '[D0] [D1 D2] LEN[D3] [D4..] BCC
 
-        Rs232SendBuffer(0) = &H55 '写数据为0x55,读数据为0x52,关闭串口0x53
+        Rs232SendBuffer(0) = C_UART_COM_WRITEDATA '写数据为0x55,读数据为0x52,关闭串口0x53
         ' The 16-bit EEPROM address goes high byte first. Example: address 500 gives 500 \ 256 = 1
         ' and 500 Mod 256 = 244 (0xF4).
         Rs232SendBuffer(1) = Rw_EEPROM_Add_Length_List(Rw_EEPROM_Add_Length_ListIndex, 0) \ 256
@@ -573,7 +573,7 @@ Partial Public Class Form1
         'TX: {0x52,0xAB,0x00,0x20,0x24}
         'Rw_EEPROM_Add_Length_List(begin,length)
 
-        Rs232SendBuffer(0) = &H52 '写数据为0x55,读数据为0x52,关闭串口0x53
+        Rs232SendBuffer(0) = C_UART_COM_READDATA '写数据为0x55,读数据为0x52,关闭串口0x53
         Rs232SendBuffer(1) = Rw_EEPROM_Add_Length_List(Rw_EEPROM_Add_Length_ListIndex, 0) \ 256
         Rs232SendBuffer(2) = Rw_EEPROM_Add_Length_List(Rw_EEPROM_Add_Length_ListIndex, 0) Mod 256
         Rs232SendBuffer(3) = Rw_EEPROM_Add_Length_List(Rw_EEPROM_Add_Length_ListIndex, 1)

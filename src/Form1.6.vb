@@ -21,8 +21,8 @@ Partial Public Class Form1
 
         Select Case RS232State
             Case 0
-                If (Rs232ReceivedBuffer(0) = &HA2) Then
-                    RS232Time = 300
+                If (Rs232ReceivedBuffer(0) = C_UART_COM_TRUE) Then
+                    RS232Time = C_UART_TIMEOUT
                     ChangeCOM_CNT = 0
                     RS232State = 1
                     Rs232Received_JS = 18
@@ -36,14 +36,14 @@ Partial Public Class Form1
                     Rs232SendBuffer(2) = Password_Byte_Tab(2)
                     Rs232SendBuffer(3) = Get_XOR(Rs232SendBuffer, 3)
                     SerialPort1.Write(Rs232SendBuffer, 0, 4)
-                ElseIf (Rs232ReceivedBuffer(0) = &HA1) Then
+                ElseIf (Rs232ReceivedBuffer(0) = C_UART_COM_ERROR) Then
                     ChangeCOM_CNT = 0
                     Rs232Received_JS = 1
                     UART_Send_COM_START()
                 End If
             Case 1
-                If (Rs232ReceivedBuffer(0) = &HA2) Then
-                    RS232Time = 300
+                If (Rs232ReceivedBuffer(0) = C_UART_COM_TRUE) Then
+                    RS232Time = C_UART_TIMEOUT
                     RS232State = 2
                     Me.SerialPort1.DiscardNull = False
                     Select Case MscommCom
@@ -68,8 +68,8 @@ Partial Public Class Form1
                 Select Case MscommCom
                     Case "Write", "Write_DebugP", "Write_All", "Write_Password"
                         Select Case Rs232ReceivedBuffer(0)
-                            Case &HA2
-                                RS232Time = 300
+                            Case C_UART_COM_TRUE
+                                RS232Time = C_UART_TIMEOUT
                                 ' Each &HA2 acknowledges one block. The next frame is built only
                                 ' after the index advances.
                                 Rw_EEPROM_Add_Length_ListIndex = Rw_EEPROM_Add_Length_ListIndex + 1
@@ -81,7 +81,7 @@ Partial Public Class Form1
                                 Else
                                     Tx_WriteDataCOM_Frame()
                                 End If
-                            Case &HA1
+                            Case C_UART_COM_ERROR
                                 ' &HA1 asks for the same frame again. Its length is byte 3 plus 4
                                 ' header bytes plus 1 trailing byte, so with 16 in byte 3, 21
                                 ' bytes are resent.
@@ -91,7 +91,7 @@ Partial Public Class Form1
                         Temp_char = Rs232ReceivedBuffer(0)
                         Select Case Temp_char
                             Case &H55 ' 'U'
-                                RS232Time = 300
+                                RS232Time = C_UART_TIMEOUT
                                 ' A read reply arrives in two parts: first the single 'U' byte,
                                 ' then byte 3 of the request plus 4 more bytes. Reading resumes at
                                 ' index 1, so the 'U' stays at index 0 and the second part also
@@ -111,7 +111,7 @@ Partial Public Class Form1
                                         Tx_ReadDataCOM_Frame()
                                     End If
                                 End If
-                            Case &HA1
+                            Case C_UART_COM_ERROR
                                 Me.SerialPort1.Write(Rs232SendBuffer, 0, 5)
                         End Select
 

@@ -11,7 +11,7 @@ Partial Public Class Form1
         Dim i As Integer
         ' The fill covers 0..16384, which is 16385 bytes, so Channel_Data_Byte needs an upper
         ' bound of at least 16384. Any byte not written below stays &HFF.
-        For i = 0 To 16384
+        For i = 0 To C_DataTABSum
             Channel_Data_Byte(i) = &HFF
         Next
 
@@ -1151,7 +1151,7 @@ Partial Public Class Form1
         Else
             IntegerToBcd(TabAddr, TextBox_开机密码.Text)
         End If
-        TabAddr = 6400
+        TabAddr = C_OFFSETAddress
         SFT_Freq_Write(TabAddr, TextBox差频值.Text)
 
         TabAddr = 6579
@@ -1320,66 +1320,66 @@ Partial Public Class Form1
             End If
             If F_None = True Then
                 For Num_Flag = 0 To 15
-                    Channel_Data_Byte(Channel * 16 + Num_Flag + 7504) = &HFF
+                    Channel_Data_Byte(Channel * 16 + Num_Flag + C_CHAddress) = &HFF
                 Next
 
                 ' For an empty channel, both status tables at 6432 and 6496 are marked deleted.
                 ' For a used channel, 6432 is always marked added, while 6496 follows the scan-add
                 ' column.
-                CHStatus_Write(Channel, "删除", 6432)
-                CHStatus_Write(Channel, "删除", 6496)
+                CHStatus_Write(Channel, "删除", C_CHSaveTabAddress)
+                CHStatus_Write(Channel, "删除", C_CHScanAddTabAddress)
                 For Num_Flag = 0 To 7
-                    Channel_Data_Byte(Channel * 8 + 11600 + Num_Flag) = 0
+                    Channel_Data_Byte(Channel * 8 + C_CHNameAddress + Num_Flag) = 0
                 Next
 
                 ' The ANI slot is written even for an empty channel.
-                WriteDTMFCode(Channel * 8 + 13648, DataGridView1.Item("ColumnANIID", Channel).Value)
+                WriteDTMFCode(Channel * 8 + C_CHAniIdAddress, DataGridView1.Item("ColumnANIID", Channel).Value)
             Else
                 ' Record layout: receive and transmit frequency take 4 bytes each and decode and
                 ' encode tone 2 bytes each, followed by bytes 12, 13 and 14. In byte 12, busy lock
                 ' is in bits 0-1, width bit 2, companding bit 3, scan add bit 4, power bit 5,
                 ' scrambler bit 6 and DTMF bit 7.
-                Channel_Freq_Write(Channel * 16 + 7504 + 0, DataGridView1.Item("Column接收频率", Channel).Value)
-                Channel_Freq_Write(Channel * 16 + 7504 + 4, DataGridView1.Item("Column发射频率", Channel).Value)
-                CTCSS_DCS_Freq_Write(Channel * 16 + 7504 + 8, DataGridView1.Item("Column亚音频解码", Channel).Value)
-                CTCSS_DCS_Freq_Write(Channel * 16 + 7504 + 10, DataGridView1.Item("Column亚音频编码", Channel).Value)
+                Channel_Freq_Write(Channel * 16 + C_CHAddress + 0, DataGridView1.Item("Column接收频率", Channel).Value)
+                Channel_Freq_Write(Channel * 16 + C_CHAddress + 4, DataGridView1.Item("Column发射频率", Channel).Value)
+                CTCSS_DCS_Freq_Write(Channel * 16 + C_CHAddress + 8, DataGridView1.Item("Column亚音频解码", Channel).Value)
+                CTCSS_DCS_Freq_Write(Channel * 16 + C_CHAddress + 10, DataGridView1.Item("Column亚音频编码", Channel).Value)
                 ' IndexOf gives -1 for a value not in the column's item list, such as an emptied
                 ' cell; Math.Max stores it as the list's first item. Because the fields are
                 ' combined with +=, an index wider than its field changes neighbouring bits.
-                Channel_Data_Byte(Channel * 16 + 7504 + 12) = Math.Max(0, Column繁忙禁发.Items.IndexOf(DataGridView1.Item("Column繁忙禁发", Channel).Value))
-                Channel_Data_Byte(Channel * 16 + 7504 + 12) += Math.Max(0, Column宽窄带.Items.IndexOf(DataGridView1.Item("Column宽窄带", Channel).Value)) << 2
-                Channel_Data_Byte(Channel * 16 + 7504 + 12) += Math.Max(0, ColumnCompanding.Items.IndexOf(DataGridView1.Item("ColumnCompanding", Channel).Value)) << 3
+                Channel_Data_Byte(Channel * 16 + C_CHAddress + 12) = Math.Max(0, Column繁忙禁发.Items.IndexOf(DataGridView1.Item("Column繁忙禁发", Channel).Value))
+                Channel_Data_Byte(Channel * 16 + C_CHAddress + 12) += Math.Max(0, Column宽窄带.Items.IndexOf(DataGridView1.Item("Column宽窄带", Channel).Value)) << 2
+                Channel_Data_Byte(Channel * 16 + C_CHAddress + 12) += Math.Max(0, ColumnCompanding.Items.IndexOf(DataGridView1.Item("ColumnCompanding", Channel).Value)) << 3
 
-                Channel_Data_Byte(Channel * 16 + 7504 + 12) += Math.Max(0, Column扫描添加.Items.IndexOf(DataGridView1.Item("Column扫描添加", Channel).Value)) << 4
-                Channel_Data_Byte(Channel * 16 + 7504 + 12) += Math.Max(0, Column发射功率.Items.IndexOf(DataGridView1.Item("Column发射功率", Channel).Value)) << 5
-                Channel_Data_Byte(Channel * 16 + 7504 + 12) += Math.Max(0, Column扰频.Items.IndexOf(DataGridView1.Item("Column扰频", Channel).Value)) << 6
-                Channel_Data_Byte(Channel * 16 + 7504 + 12) += Math.Max(0, ColumnDTMF.Items.IndexOf(DataGridView1.Item("ColumnDTMF", Channel).Value)) << 7
+                Channel_Data_Byte(Channel * 16 + C_CHAddress + 12) += Math.Max(0, Column扫描添加.Items.IndexOf(DataGridView1.Item("Column扫描添加", Channel).Value)) << 4
+                Channel_Data_Byte(Channel * 16 + C_CHAddress + 12) += Math.Max(0, Column发射功率.Items.IndexOf(DataGridView1.Item("Column发射功率", Channel).Value)) << 5
+                Channel_Data_Byte(Channel * 16 + C_CHAddress + 12) += Math.Max(0, Column扰频.Items.IndexOf(DataGridView1.Item("Column扰频", Channel).Value)) << 6
+                Channel_Data_Byte(Channel * 16 + C_CHAddress + 12) += Math.Max(0, ColumnDTMF.Items.IndexOf(DataGridView1.Item("ColumnDTMF", Channel).Value)) << 7
                 ' Byte 13 holds the squelch mode from bit 0, shift direction from bit 3, reverse
                 ' in bit 5 and whisper from bit 6.
-                Channel_Data_Byte(Channel * 16 + 7504 + 13) = Math.Max(0, Column静噪模式.Items.IndexOf(DataGridView1.Item("Column静噪模式", Channel).Value))
+                Channel_Data_Byte(Channel * 16 + C_CHAddress + 13) = Math.Max(0, Column静噪模式.Items.IndexOf(DataGridView1.Item("Column静噪模式", Channel).Value))
                 ' The shift direction comes from comparing the receive and transmit frequencies.
                 ' The record at 7472 instead takes it from ComboBox差频方向.
-                Channel_Data_Byte(Channel * 16 + 7504 + 13) += Get_SFT_Flag(DataGridView1.Item("Column接收频率", Channel).Value, DataGridView1.Item("Column发射频率", Channel).Value) << 3
+                Channel_Data_Byte(Channel * 16 + C_CHAddress + 13) += Get_SFT_Flag(DataGridView1.Item("Column接收频率", Channel).Value, DataGridView1.Item("Column发射频率", Channel).Value) << 3
 
-                Channel_Data_Byte(Channel * 16 + 7504 + 13) += Math.Max(0, Column倒频.Items.IndexOf(DataGridView1.Item("Column倒频", Channel).Value)) << 5
-                Channel_Data_Byte(Channel * 16 + 7504 + 13) += Math.Max(0, ColumnWhisper.Items.IndexOf(DataGridView1.Item("ColumnWhisper", Channel).Value)) << 6
-                Channel_Data_Byte(Channel * 16 + 7504 + 14) = Math.Max(0, ColumnQuickCallID.Items.IndexOf(DataGridView1.Item("ColumnQuickCallID", Channel).Value))
+                Channel_Data_Byte(Channel * 16 + C_CHAddress + 13) += Math.Max(0, Column倒频.Items.IndexOf(DataGridView1.Item("Column倒频", Channel).Value)) << 5
+                Channel_Data_Byte(Channel * 16 + C_CHAddress + 13) += Math.Max(0, ColumnWhisper.Items.IndexOf(DataGridView1.Item("ColumnWhisper", Channel).Value)) << 6
+                Channel_Data_Byte(Channel * 16 + C_CHAddress + 14) = Math.Max(0, ColumnQuickCallID.Items.IndexOf(DataGridView1.Item("ColumnQuickCallID", Channel).Value))
                 '------------------------------------------------------------------------
                 If DataGridView1.Item("Column信道别名", Channel).Value = "" Then
                     For Num_Flag = 0 To 7
-                        Channel_Data_Byte(Channel * 8 + 11600 + Num_Flag) = 0
+                        Channel_Data_Byte(Channel * 8 + C_CHNameAddress + Num_Flag) = 0
                     Next
                 Else
-                    System.Text.Encoding.ASCII.GetBytes(DataGridView1.Item("Column信道别名", Channel).Value.PadRight(8, Chr(0)), 0, 8, Channel_Data_Byte, Channel * 8 + 11600)
+                    System.Text.Encoding.ASCII.GetBytes(DataGridView1.Item("Column信道别名", Channel).Value.PadRight(8, Chr(0)), 0, 8, Channel_Data_Byte, Channel * 8 + C_CHNameAddress)
                 End If
-                WriteDTMFCode(Channel * 8 + 13648, DataGridView1.Item("ColumnANIID", Channel).Value)
+                WriteDTMFCode(Channel * 8 + C_CHAniIdAddress, DataGridView1.Item("ColumnANIID", Channel).Value)
                 If Column扫描添加.Items.IndexOf(DataGridView1.Item("Column扫描添加", Channel).Value) <> 0 Then
-                    CHStatus_Write(Channel, "添加", 6496)
+                    CHStatus_Write(Channel, "添加", C_CHScanAddTabAddress)
                 Else
-                    CHStatus_Write(Channel, "删除", 6496)
+                    CHStatus_Write(Channel, "删除", C_CHScanAddTabAddress)
                 End If
 
-                CHStatus_Write(Channel, "添加", 6432)
+                CHStatus_Write(Channel, "添加", C_CHSaveTabAddress)
             End If
         Next
 #End Region

@@ -30,7 +30,7 @@ Partial Public Class Form1
         ' Only three bytes at &HAC are copied into the 8-byte buffer. Bytes 3..7 stay zero, and
         ' since the result is not trimmed, the text holds all eight characters.
         If F_ReadPassword Then
-            Y = &HAC
+            Y = C_PasswordAddress
             j = 0
             For j = 0 To 2
                 Channel16Byte(j) = Channel_Data_Byte(j + Y)
@@ -561,7 +561,7 @@ Partial Public Class Form1
             End If
             TextBox_开机密码.Text = Temp1
 
-            TextBox差频值.Text = SFT_Freq(&H1900)
+            TextBox差频值.Text = SFT_Freq(C_OFFSETAddress)
 
             ''''''''''''''''''''''''''''''''''''''''
 
@@ -692,8 +692,8 @@ Partial Public Class Form1
             ''''''''''''''''''''''''''''''''''
 
             For i = 0 To CHSUM - 1
-                DataGridView1.Item("Column接收频率", i).Value = Channel_Freq(i * 16 + &H1D50 + 0)
-                DataGridView1.Item("Column发射频率", i).Value = Channel_Freq(i * 16 + &H1D50 + 4)
+                DataGridView1.Item("Column接收频率", i).Value = Channel_Freq(i * 16 + C_CHAddress + 0)
+                DataGridView1.Item("Column发射频率", i).Value = Channel_Freq(i * 16 + C_CHAddress + 4)
 
                 ' A channel counts as empty when its receive frequency decodes to "" or when
                 ' CHStatus_Read reports it unused. F_None is reset on every pass, so one empty
@@ -704,7 +704,7 @@ Partial Public Class Form1
                     F_None = True
                 End If
 
-                If CHStatus_Read(i, &H1920) Then
+                If CHStatus_Read(i, C_CHSaveTabAddress) Then
 
                 Else
                     F_None = True
@@ -720,49 +720,49 @@ Partial Public Class Form1
                 ' A combo cell whose value is missing from its column's Items raises the grid's
                 ' DataError event. Any tone that is not listed yet is therefore added before it is
                 ' assigned. The same applies to the encode column below.
-                If Column亚音频解码.Items.Contains(CTCSS_DCS_Freq(i * 16 + &H1D50 + 8, Column亚音频解码.Items(0))) Then
+                If Column亚音频解码.Items.Contains(CTCSS_DCS_Freq(i * 16 + C_CHAddress + 8, Column亚音频解码.Items(0))) Then
                 Else
-                    Column亚音频解码.Items.Add(CTCSS_DCS_Freq(i * 16 + &H1D50 + 8, Column亚音频解码.Items(0)))
+                    Column亚音频解码.Items.Add(CTCSS_DCS_Freq(i * 16 + C_CHAddress + 8, Column亚音频解码.Items(0)))
 
                 End If
-                DataGridView1.Item("Column亚音频解码", i).Value = CTCSS_DCS_Freq(i * 16 + &H1D50 + 8, Column亚音频解码.Items(0))
+                DataGridView1.Item("Column亚音频解码", i).Value = CTCSS_DCS_Freq(i * 16 + C_CHAddress + 8, Column亚音频解码.Items(0))
 
-                If Column亚音频编码.Items.Contains(CTCSS_DCS_Freq(i * 16 + &H1D50 + 10, Column亚音频编码.Items(0))) Then
+                If Column亚音频编码.Items.Contains(CTCSS_DCS_Freq(i * 16 + C_CHAddress + 10, Column亚音频编码.Items(0))) Then
                 Else
 
-                    Column亚音频编码.Items.Add(CTCSS_DCS_Freq(i * 16 + &H1D50 + 10, Column亚音频编码.Items(0)))
+                    Column亚音频编码.Items.Add(CTCSS_DCS_Freq(i * 16 + C_CHAddress + 10, Column亚音频编码.Items(0)))
                 End If
-                DataGridView1.Item("Column亚音频编码", i).Value = CTCSS_DCS_Freq(i * 16 + &H1D50 + 10, Column亚音频编码.Items(0))
+                DataGridView1.Item("Column亚音频编码", i).Value = CTCSS_DCS_Freq(i * 16 + C_CHAddress + 10, Column亚音频编码.Items(0))
 
 
                 ' Byte 12 of the record uses the same bit layout as the single-channel byte at
                 ' &H1D3C above. Bits 1..0 give a 0..3 index and each higher bit is a 0/1 index.
-                DataGridView1.Item("Column繁忙禁发", i).Value = Column繁忙禁发.Items(Channel_Data_Byte(i * 16 + &H1D50 + 12) And (Bit1 Or Bit0))
-                DataGridView1.Item("Column宽窄带", i).Value = Column宽窄带.Items((Channel_Data_Byte(i * 16 + &H1D50 + 12) And Bit2) >> 2)
-                DataGridView1.Item("ColumnCompanding", i).Value = ColumnCompanding.Items((Channel_Data_Byte(i * 16 + &H1D50 + 12) And Bit3) >> 3)
+                DataGridView1.Item("Column繁忙禁发", i).Value = Column繁忙禁发.Items(Channel_Data_Byte(i * 16 + C_CHAddress + 12) And (Bit1 Or Bit0))
+                DataGridView1.Item("Column宽窄带", i).Value = Column宽窄带.Items((Channel_Data_Byte(i * 16 + C_CHAddress + 12) And Bit2) >> 2)
+                DataGridView1.Item("ColumnCompanding", i).Value = ColumnCompanding.Items((Channel_Data_Byte(i * 16 + C_CHAddress + 12) And Bit3) >> 3)
 
-                DataGridView1.Item("Column扫描添加", i).Value = Column扫描添加.Items((Channel_Data_Byte(i * 16 + &H1D50 + 12) And Bit4) >> 4)
+                DataGridView1.Item("Column扫描添加", i).Value = Column扫描添加.Items((Channel_Data_Byte(i * 16 + C_CHAddress + 12) And Bit4) >> 4)
 
-                DataGridView1.Item("Column发射功率", i).Value = Column发射功率.Items((Channel_Data_Byte(i * 16 + &H1D50 + 12) And Bit5) >> 5)
+                DataGridView1.Item("Column发射功率", i).Value = Column发射功率.Items((Channel_Data_Byte(i * 16 + C_CHAddress + 12) And Bit5) >> 5)
 
-                DataGridView1.Item("Column扰频", i).Value = Column扰频.Items((Channel_Data_Byte(i * 16 + &H1D50 + 12) And Bit6) >> 6)
+                DataGridView1.Item("Column扰频", i).Value = Column扰频.Items((Channel_Data_Byte(i * 16 + C_CHAddress + 12) And Bit6) >> 6)
 
-                DataGridView1.Item("ColumnDTMF", i).Value = ColumnDTMF.Items((Channel_Data_Byte(i * 16 + &H1D50 + 12) And Bit7) >> 7)
+                DataGridView1.Item("ColumnDTMF", i).Value = ColumnDTMF.Items((Channel_Data_Byte(i * 16 + C_CHAddress + 12) And Bit7) >> 7)
 
-                DataGridView1.Item("Column静噪模式", i).Value = Column静噪模式.Items(Channel_Data_Byte(i * 16 + &H1D50 + 13) And (Bit2 Or Bit1 Or Bit0))
+                DataGridView1.Item("Column静噪模式", i).Value = Column静噪模式.Items(Channel_Data_Byte(i * 16 + C_CHAddress + 13) And (Bit2 Or Bit1 Or Bit0))
 
-                DataGridView1.Item("Column倒频", i).Value = Column倒频.Items((Channel_Data_Byte(i * 16 + &H1D50 + 13) And Bit5) >> 5)
+                DataGridView1.Item("Column倒频", i).Value = Column倒频.Items((Channel_Data_Byte(i * 16 + C_CHAddress + 13) And Bit5) >> 5)
 
-                DataGridView1.Item("ColumnWhisper", i).Value = ColumnWhisper.Items((Channel_Data_Byte(i * 16 + &H1D50 + 13) And Bit6) >> 6)
-                DataGridView1.Item("ColumnQuickCallID", i).Value = ColumnQuickCallID.Items(Channel_Data_Byte(i * 16 + &H1D50 + 14))
+                DataGridView1.Item("ColumnWhisper", i).Value = ColumnWhisper.Items((Channel_Data_Byte(i * 16 + C_CHAddress + 13) And Bit6) >> 6)
+                DataGridView1.Item("ColumnQuickCallID", i).Value = ColumnQuickCallID.Items(Channel_Data_Byte(i * 16 + C_CHAddress + 14))
 
 
                 ' All 8 bytes are used as they are, with no trim or empty check, unlike the
                 ' aliases at &H1B00.
-                DataGridView1.Item("Column信道别名", i).Value = Encoding.ASCII.GetString(Channel_Data_Byte, i * 8 + &H2D50, 8)
+                DataGridView1.Item("Column信道别名", i).Value = Encoding.ASCII.GetString(Channel_Data_Byte, i * 8 + C_CHNameAddress, 8)
 
 
-                DataGridView1.Item("ColumnANIID", i).Value = ReadDTMFCode(i * 8 + &H3550)
+                DataGridView1.Item("ColumnANIID", i).Value = ReadDTMFCode(i * 8 + C_CHAniIdAddress)
 
 SKIP_Channel:
 
