@@ -282,7 +282,7 @@ Partial Public Class Form1
         DataGridView1.Item("ColumnDTMF", RowIndex).Value = ColumnDTMF.Items(0)
         DataGridView1.Item("Column倒频", RowIndex).Value = Column倒频.Items(0)
         ' The default alias is built from the 1-based channel number, e.g. row 0 gives "CH.001".
-        DataGridView1.Item("Column信道别名", RowIndex).Value = "CH." & String.Format("{0:000}", RowIndex + 1).ToString
+        DataGridView1.Item("Column信道别名", RowIndex).Value = "CH." & String.Format("{0:000}", RowIndex + 1)
         DataGridView1.Item("ColumnCompanding", RowIndex).Value = ColumnCompanding.Items(0)
         DataGridView1.Item("Column扰频", RowIndex).Value = Column扰频.Items(0)
         DataGridView1.Item("ColumnWhisper", RowIndex).Value = ColumnWhisper.Items(0)

@@ -31,7 +31,7 @@ Partial Public Class Form1
         End If
         myfile.WriteLine(TabControl1.Width)
         myfile.WriteLine(Me.Width)
-        myfile.WriteLine(TextBox电子串号.Text.ToString)
+        myfile.WriteLine(TextBox电子串号.Text)
         myfile.WriteLine(TextBoxMaxFreqRang.Text)
         myfile.WriteLine(TextBoxMinFreqRang.Text)
         myfile.WriteLine(NumericUpDownSI_CTRL0.Value)
@@ -235,7 +235,7 @@ Partial Public Class Form1
         myfile.WriteLine(NumericUpDown_对比度.Value)
         '写PTTID
 
-        myfile.WriteLine(TextBoxPTTID.Text.ToString)
+        myfile.WriteLine(TextBoxPTTID.Text)
 
         '写遥晕遥毙ANI
         myfile.WriteLine(TextBox_ANI_EndTx.Text)
@@ -245,8 +245,8 @@ Partial Public Class Form1
         myfile.WriteLine(TextBox遥毙.Text)
         myfile.WriteLine(TextBox激活.Text)
 
-        myfile.WriteLine(TextBox开机显示2.Text.ToString)
-        myfile.WriteLine(TextBox开机显示1.Text.ToString)
+        myfile.WriteLine(TextBox开机显示2.Text)
+        myfile.WriteLine(TextBox开机显示1.Text)
 
         '频段-密码写频参数
         myfile.WriteLine(TextBox频段1密码.Text)
@@ -438,7 +438,7 @@ Partial Public Class Form1
     ''' SerialPort1 already has.
     ''' </summary>
     Public Function RS232_StartInit(ByVal ComStr As String, ByVal AddressList(,) As UInt32) As Boolean
-        Dim ZZ As UInt32
+        Dim i As UInt32
         Try
             ' A port that is already open is treated like one that failed to open: a warning is
             ' shown and False is returned. For a Language other than "en" or "zh-CHS" no message
@@ -473,9 +473,9 @@ Partial Public Class Form1
         ' Each row of AddressList is (start address, length), and the count is the row count, so
         ' an n-row table gives n. Rw_EEPROM_Add_Length_List must have at least that many rows.
         Rw_EEPROM_Add_Length_ListSum = UBound(AddressList) + 1
-        For ZZ = 0 To UBound(AddressList)
-            Rw_EEPROM_Add_Length_List(ZZ, 0) = AddressList(ZZ, 0)
-            Rw_EEPROM_Add_Length_List(ZZ, 1) = AddressList(ZZ, 1)
+        For i = 0 To UBound(AddressList)
+            Rw_EEPROM_Add_Length_List(i, 0) = AddressList(i, 0)
+            Rw_EEPROM_Add_Length_List(i, 1) = AddressList(i, 1)
         Next
         ' Session state and the address table are all set before Timer1 starts and before the
         ' start byte is sent.

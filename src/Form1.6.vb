@@ -3,9 +3,6 @@ Partial Public Class Form1
 
 
     Private Sub SerialPort1_DataReceived(sender As System.Object, e As System.IO.Ports.SerialDataReceivedEventArgs) Handles SerialPort1.DataReceived
-        Dim i As Integer
-        Dim Temp_Data As Byte
-        Dim Temp_char As Byte
 
         If F_RS232_End = True Then
             Exit Sub
@@ -88,8 +85,7 @@ Partial Public Class Form1
                                 Me.SerialPort1.Write(Rs232SendBuffer, 0, Rs232SendBuffer(3) + 4 + 1)
                         End Select
                     Case "Read", "Read_DebugP", "Read_Password"
-                        Temp_char = Rs232ReceivedBuffer(0)
-                        Select Case Temp_char
+                        Select Case Rs232ReceivedBuffer(0)
                             Case &H55 ' 'U'
                                 RS232Time = C_UART_TIMEOUT
                                 ' A read reply arrives in two parts: first the single 'U' byte,
@@ -123,10 +119,10 @@ Partial Public Class Form1
 
     Public Function Channel_Freq(ByVal Address As Integer)
         Dim temp_Num As Integer
-        Dim dblTemp As Byte()
+        Dim FreqBytes As Byte()
         Dim TEMP_TX As Double
         Dim Str_TX As String
-        ReDim dblTemp(3)
+        ReDim FreqBytes(3)
         TEMP_TX = 0
         Str_TX = ""
 
@@ -134,10 +130,10 @@ Partial Public Class Form1
             ' Bytes are stored high byte first, while BitConverter reads in machine order
             ' (little-endian on x86), so they are reversed. Example: 08 A4 86 40 = 145000000,
             ' shown as "145.00000".
-            dblTemp(3 - temp_Num) = Channel_Data_Byte(Address + temp_Num)
+            FreqBytes(3 - temp_Num) = Channel_Data_Byte(Address + temp_Num)
         Next
 
-        TEMP_TX = BitConverter.ToUInt32(dblTemp, 0)
+        TEMP_TX = BitConverter.ToUInt32(FreqBytes, 0)
 
         ' A value outside MinFreq..MaxFreq is shown as an empty string.
         If (MaxFreq >= TEMP_TX) Then
@@ -156,18 +152,18 @@ Partial Public Class Form1
 
     Public Function SFT_Freq(ByVal Address As Integer)
         Dim temp_Num As Integer
-        Dim dblTemp As Byte()
+        Dim FreqBytes As Byte()
         Dim TEMP_TX As Double
         Dim Str_TX As String
-        ReDim dblTemp(3)
+        ReDim FreqBytes(3)
         TEMP_TX = 0
         Str_TX = ""
 
         For temp_Num = 0 To 3 Step 1
-            dblTemp(3 - temp_Num) = Channel_Data_Byte(Address + temp_Num)
+            FreqBytes(3 - temp_Num) = Channel_Data_Byte(Address + temp_Num)
         Next
 
-        TEMP_TX = BitConverter.ToUInt32(dblTemp, 0)
+        TEMP_TX = BitConverter.ToUInt32(FreqBytes, 0)
 
         ' Unlike Channel_Freq, an out-of-range offset is shown as "000.00000" rather than blank.
         If (SFTMaxFreq >= TEMP_TX) Then
@@ -188,11 +184,7 @@ Partial Public Class Form1
     Public Function Channel_Name(ByVal Address As Integer)
         Dim I As Integer
         Dim temp_Str As String
-        Dim temp_Str_Limit As String
-        Dim Temp_Num() As Byte
-        ReDim Temp_Num(5)
         temp_Str = ""
-        I = 0
         For I = 0 To 5 Step 1
             ' Bytes past the end of ASCII_TAB add nothing. Trailing spaces are trimmed.
             If (Channel_Data_Byte(I + Address) > UBound(ASCII_TAB)) Then
@@ -201,8 +193,7 @@ Partial Public Class Form1
                 temp_Str = temp_Str + ASCII_TAB(Channel_Data_Byte(I + Address))
             End If
         Next
-        temp_Str_Limit = RTrim(temp_Str)
-        Return temp_Str_Limit
+        Return RTrim(temp_Str)
     End Function
 
     Public Function CTCSS_DCS_Freq(ByVal Address As Integer, ByVal Temp_Name As String)
@@ -213,7 +204,6 @@ Partial Public Class Form1
         ReDim Temp_Num(0)
 
         temp_Value = ""
-        I = 0
         For I = 0 To 1 Step 1
             Temp_Num(0) = Channel_Data_Byte(Address + I)
             temp_Value = temp_Value + BitConverter.ToString(Temp_Num)
@@ -272,7 +262,6 @@ Partial Public Class Form1
     Public Sub CTCSS_DCS_Freq_Write(ByVal Address As Integer, ByVal Temp_string As String)
         Dim Temp_F As UInt32
         Dim Temp_List As Byte()
-        Dim I As Integer
 
         If IsNumeric(Temp_string) Then
             ' Converting to UInt32 rounds, so a float product such as 885.99999 still stores 886,
@@ -283,13 +272,13 @@ Partial Public Class Form1
             Channel_Data_Byte(1 + Address) = Temp_List(0)
         Else
             ' Temp_string must be non-empty when it reaches this point.
-            If "D" = Temp_string.ToString().Substring(0, 1) Then
-                Temp_F = CUInt(Temp_string.ToString.Substring(1, 3))
+            If "D" = Temp_string.Substring(0, 1) Then
+                Temp_F = CUInt(Temp_string.Substring(1, 3))
                 ' The three digits after "D" are read as octal, so "D023N" stores 19 as 00 13. The
                 ' input must have the form D, three octal digits, then N or I.
                 Channel_Data_Byte(1 + Address) = CLng("&H" & Hex("&O" & CStr(Temp_F))) And &HFF
                 Channel_Data_Byte(0 + Address) = (CLng("&H" + Hex("&O" + CStr(Temp_F))) And &HFF00) >> 8
-                If ("N" = Temp_string.ToString().Substring(4, 1)) Then
+                If ("N" = Temp_string.Substring(4, 1)) Then
                     ' Adding works like OR here because a 9-bit code leaves at most 1 in the high
                     ' byte. &H28 and &HA8 also set &H08, which the reader masks off.
                     Channel_Data_Byte(0 + Address) = Channel_Data_Byte(0 + Address) + &H28
@@ -359,14 +348,12 @@ Partial Public Class Form1
     End Function
     Public Function GetASCIIIndex(ByVal TEMP_String As String)
         Dim i As Integer
-        Dim Temp As Byte
-        Temp = &HFF
         For i = 0 To UBound(ASCII_TAB)
             If (TEMP_String = ASCII_TAB(i)) Then
                 Return i
             End If
         Next
-        Return Temp
+        Return &HFF
     End Function
 
     Public Function GetDTMFNum(ByVal Temp As Byte)
@@ -382,7 +369,6 @@ Partial Public Class Form1
     Public Sub WriteDTMFCode(ByVal Memory_Address As Integer, ByVal dtmfstr As String)
         Dim I As Integer
         Dim temp_str() As Byte
-        ReDim temp_str(16)
         Try
             temp_str = System.Text.Encoding.Default.GetBytes(dtmfstr)
         Catch ex As Exception
@@ -514,15 +500,12 @@ Partial Public Class Form1
                 j = j + 1
             End If
             Temp_TAB(j) = TONEDelay
-
-            Dim Tempx As Char
             ' The duration starts at TONEDelay. "-" adds TONEDelay, "_" halves it and "." adds
             ' half. With TONEDelay 20, "5-" gives note 11 and duration 40.
             While (TEMP_String.Chars(i) = "-" _
             Or TEMP_String.Chars(i) = "_" _
             Or TEMP_String.Chars(i) = ".")
-                Tempx = TEMP_String.Chars(i)
-                Select Case Tempx
+                Select Case TEMP_String.Chars(i)
                     Case "-"
                         Temp_TAB(j) = Temp_TAB(j) + TONEDelay
                     Case "_"

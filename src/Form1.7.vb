@@ -75,10 +75,9 @@ Partial Public Class Form1
 
 #Region "通用参数"
         TabAddr = 16
-        Dim Freq_text0 As String = "TC-275"
         ' Exactly 16 characters are taken: shorter text is NUL padded and longer text is cut at
         ' 16. Characters outside ASCII become '?'.
-        System.Text.Encoding.ASCII.GetBytes(Freq_text0.PadRight(16, Chr(0)), 0, 16, Channel_Data_Byte, TabAddr)
+        System.Text.Encoding.ASCII.GetBytes("TC-275".PadRight(16, Chr(0)), 0, 16, Channel_Data_Byte, TabAddr)
 
         TabAddr = 32
         ' The text is space padded to 16 and cut at 16. The same text is written again at 6256 and
@@ -1073,7 +1072,7 @@ Partial Public Class Form1
         ' This uses the system default code page, not ASCII. Only the first 16 bytes are used, and
         ' any of the 16 left over are set to 255. Blank text gives an empty array with upper bound
         ' -1, so all 16 become 255.
-        tempa = System.Text.Encoding.Default.GetBytes(TextBoxPTTID.Text.ToString)
+        tempa = System.Text.Encoding.Default.GetBytes(TextBoxPTTID.Text)
 
         For i = 0 To 15
             If i > UBound(tempa, 1) Then
@@ -1084,7 +1083,7 @@ Partial Public Class Form1
         Next
 
         TabAddr = 6304
-        tempa = System.Text.Encoding.Default.GetBytes(TextBox_ANI_EndTx.Text.ToString)
+        tempa = System.Text.Encoding.Default.GetBytes(TextBox_ANI_EndTx.Text)
 
         For i = 0 To 15
             If i > UBound(tempa, 1) Then

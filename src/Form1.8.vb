@@ -17,21 +17,15 @@ Partial Public Class Form1
         Dim i As Integer
         Dim j, X, Y As Integer
         Dim Strings As String
-        Dim buffer() As Byte = New Byte(15) {}
-        Dim buf() As String
         X = 0
         Y = 0
-
-        Dim data(5) As Byte
         Dim Channel16Byte(7) As Byte
         Dim Temp1 As String
         Dim Temp2 As Integer
-        Dim TXT As TextBox
         ' Only three bytes at &HAC are copied into the 8-byte buffer. Bytes 3..7 stay zero, and
         ' since the result is not trimmed, the text holds all eight characters.
         If F_ReadPassword Then
             Y = C_PasswordAddress
-            j = 0
             For j = 0 To 2
                 Channel16Byte(j) = Channel_Data_Byte(j + Y)
             Next
@@ -127,22 +121,22 @@ Partial Public Class Form1
             ' The two bytes are joined big-endian into one word. pga gain is bits 10..6 (0..31)
             ' and pow gain is bits 14..11 (0..15). For &H5A40, pga = (&H5A40 >> 6) And 31 = 9, and
             ' pow = &H5A40 >> 11 = 11.
-            Temp2 = CInt(Channel_Data_Byte(Y + 8 + 4 + 1))
+            Temp2 = Channel_Data_Byte(Y + 8 + 4 + 1)
             Temp2 = Temp2 << 8
-            Temp2 = Temp2 Or (CInt(Channel_Data_Byte(Y + 8 + 4 + 1 + 1)))
+            Temp2 = Temp2 Or Channel_Data_Byte(Y + 8 + 4 + 1 + 1)
             NumericUpDown_pga_gain.Value = (Temp2 >> 6) And (Bit4 Or Bit3 Or Bit2 Or Bit1 Or Bit0)
 
             NumericUpDown_pow_gain.Value = ((Temp2 >> 11) And 15)
 
 
-            Temp2 = CInt(Channel_Data_Byte(Y + 0 + 32 + 1))
+            Temp2 = Channel_Data_Byte(Y + 0 + 32 + 1)
             Temp2 = Temp2 << 8
-            Temp2 = Temp2 Or (CInt(Channel_Data_Byte(Y + 0 + 32 + 1 + 1)))
+            Temp2 = Temp2 Or Channel_Data_Byte(Y + 0 + 32 + 1 + 1)
             NumericUpDown_40H.Value = (Temp2 And 255)
 
-            Temp2 = CInt(Channel_Data_Byte(Y + 4 + 32 + 1))
+            Temp2 = Channel_Data_Byte(Y + 4 + 32 + 1)
             Temp2 = Temp2 << 8
-            Temp2 = Temp2 Or (CInt(Channel_Data_Byte(Y + 4 + 32 + 1 + 1)))
+            Temp2 = Temp2 Or Channel_Data_Byte(Y + 4 + 32 + 1 + 1)
             ' Bit 14 (&H4000) of the word is the flag. Voice gain tx is bits 6..0 and voice gain
             ' rx is bits 13..7, both 0..127.
             If Temp2 And &H4000 Then
@@ -157,29 +151,29 @@ Partial Public Class Form1
 
 
             ''''$0C AGC
-            Temp2 = CInt(Channel_Data_Byte(Y + 8 + 32 + 1))
+            Temp2 = Channel_Data_Byte(Y + 8 + 32 + 1)
             Temp2 = Temp2 << 8
-            Temp2 = Temp2 Or (CInt(Channel_Data_Byte(Y + 8 + 32 + 1 + 1)))
+            Temp2 = Temp2 Or Channel_Data_Byte(Y + 8 + 32 + 1 + 1)
             NumericUpDown_gain_tx.Value = (Temp2 >> 8) And 15
 
             ' Each field in this block is a big-endian word read from Y+1+n and Y+2+n, one byte
             ' past the n shown in the comment. The narrow-band block at &H3B0 uses exactly the
             ' same offsets.
             Y = &H360  '$0C BIT 4~15 
-            X = CInt(Channel_Data_Byte(Y + 1 + 12))
-            X = X << 8 Or (CInt(Channel_Data_Byte(Y + 2 + 12)))
+            X = Channel_Data_Byte(Y + 1 + 12)
+            X = X << 8 Or Channel_Data_Byte(Y + 2 + 12)
             ' 4032 is &HFC0, which masks bits 11..6, so the result is 0..63. A word of &H0A80
             ' gives (&H0A80 And &HFC0) >> 6 = 42.
             NumericUpDown_w_agc_target_pwr.Value = (X And 4032) >> 6
 
             '$10 BIT 4~15 
-            X = CInt(Channel_Data_Byte(Y + 1 + 16))
-            X = X << 8 Or (CInt(Channel_Data_Byte(Y + 2 + 16)))
+            X = Channel_Data_Byte(Y + 1 + 16)
+            X = X << 8 Or Channel_Data_Byte(Y + 2 + 16)
             NumericUpDown_w_agc_thd.Value = X And 31
 
             '$14 BIT 2~15 
-            X = CInt(Channel_Data_Byte(Y + 1 + 20))
-            X = X << 8 Or (CInt(Channel_Data_Byte(Y + 2 + 20)))
+            X = Channel_Data_Byte(Y + 1 + 20)
+            X = X << 8 Or Channel_Data_Byte(Y + 2 + 20)
             ' Not 64511 is &HFFFF0400 as a 32-bit Integer. X holds at most 16 bits, so only bit 10
             ' (&H400) decides the box. Option Strict Off turns any nonzero result into True.
             If X And Not 64511 Then
@@ -189,8 +183,8 @@ Partial Public Class Form1
             End If
 
             '$18 BIT 0~15 
-            X = CInt(Channel_Data_Byte(Y + 1 + 24))
-            X = X << 8 Or (CInt(Channel_Data_Byte(Y + 2 + 24)))
+            X = Channel_Data_Byte(Y + 1 + 24)
+            X = X << 8 Or Channel_Data_Byte(Y + 2 + 24)
 
             ' The word packs two 7-bit thresholds: bits 6..0 are the low one and bits 13..7 are
             ' the high one. For X = &H1234 (4660), low = 52 and high = 36. Bits 15..14 are
@@ -201,16 +195,16 @@ Partial Public Class Form1
             NumericUpDownpkdet_th_h_w.Value = (X >> 7) And (Bit6 Or Bit5 Or Bit4 Or Bit3 Or Bit2 Or Bit1 Or Bit0)
 
             '$1C BIT 0~15 
-            X = CInt(Channel_Data_Byte(Y + 1 + 28))
-            X = X << 8 Or (CInt(Channel_Data_Byte(Y + 2 + 28)))
+            X = Channel_Data_Byte(Y + 1 + 28)
+            X = X << 8 Or Channel_Data_Byte(Y + 2 + 28)
 
             NumericUpDownrssi3_th_l_w.Value = X And (Bit6 Or Bit5 Or Bit4 Or Bit3 Or Bit2 Or Bit1 Or Bit0)
 
             NumericUpDownrssi3_th_h_w.Value = (X >> 7) And (Bit6 Or Bit5 Or Bit4 Or Bit3 Or Bit2 Or Bit1 Or Bit0)
 
             '$20 BIT 5 ~15 
-            X = CInt(Channel_Data_Byte(Y + 1 + 32))
-            X = X << 8 Or (CInt(Channel_Data_Byte(Y + 2 + 32)))
+            X = Channel_Data_Byte(Y + 1 + 32)
+            X = X << 8 Or Channel_Data_Byte(Y + 2 + 32)
             ' Not 65503 leaves only bit 5 (&H20) inside the 16-bit word, so the box follows that
             ' single bit.
             If X And Not 65503 Then
@@ -220,23 +214,23 @@ Partial Public Class Form1
             End If
 
             '$24 BIT 0~15 
-            X = CInt(Channel_Data_Byte(Y + 1 + 36))
-            X = X << 8 Or (CInt(Channel_Data_Byte(Y + 2 + 36)))
+            X = Channel_Data_Byte(Y + 1 + 36)
+            X = X << 8 Or Channel_Data_Byte(Y + 2 + 36)
             ' Unlike the paired fields around it, the opening threshold is not masked. It keeps
             ' bits 15..7, so it can reach 511. The closing threshold is bits 6..0.
             TextBox宽带噪声开启阀值.Text = X >> 7
             TextBox宽带关闭阀值.Text = X And 127
 
             '$28 BIT 0~15 
-            X = CInt(Channel_Data_Byte(Y + 1 + 40))
-            X = X << 8 Or (CInt(Channel_Data_Byte(Y + 2 + 40)))
+            X = Channel_Data_Byte(Y + 1 + 40)
+            X = X << 8 Or Channel_Data_Byte(Y + 2 + 40)
             NumericUpDownnnoise2_th_l_w.Value = X And (Bit6 Or Bit5 Or Bit4 Or Bit3 Or Bit2 Or Bit1 Or Bit0)
 
             NumericUpDownnoise2_th_h_w.Value = (X >> 7) And (Bit6 Or Bit5 Or Bit4 Or Bit3 Or Bit2 Or Bit1 Or Bit0)
 
             '$34 BIT 0~15 
-            X = CInt(Channel_Data_Byte(Y + 1 + 44))
-            X = X << 8 Or (CInt(Channel_Data_Byte(Y + 2 + 44)))
+            X = Channel_Data_Byte(Y + 1 + 44)
+            X = X << 8 Or Channel_Data_Byte(Y + 2 + 44)
 
             NumericUpDownwnmodu_th_l_w.Value = X And (Bit6 Or Bit5 Or Bit4 Or Bit3 Or Bit2 Or Bit1 Or Bit0)
 
@@ -244,18 +238,18 @@ Partial Public Class Form1
 
             '''''''''''''''''''''''''''''''''''''''''''
             Y = &H3B0  '$0C BIT 4~15 
-            X = CInt(Channel_Data_Byte(Y + 1 + 12))
-            X = X << 8 Or (CInt(Channel_Data_Byte(Y + 2 + 12)))
+            X = Channel_Data_Byte(Y + 1 + 12)
+            X = X << 8 Or Channel_Data_Byte(Y + 2 + 12)
             NumericUpDown_n_agc_target_pwr.Value = (X And 4032) >> 6
 
             '$10 BIT 4~15 
-            X = CInt(Channel_Data_Byte(Y + 1 + 16))
-            X = X << 8 Or (CInt(Channel_Data_Byte(Y + 2 + 16)))
+            X = Channel_Data_Byte(Y + 1 + 16)
+            X = X << 8 Or Channel_Data_Byte(Y + 2 + 16)
             NumericUpDown_n_agc_thd.Value = (X And 31)
 
             '$14 BIT 2~15 
-            X = CInt(Channel_Data_Byte(Y + 1 + 20))
-            X = X << 8 Or (CInt(Channel_Data_Byte(Y + 2 + 20)))
+            X = Channel_Data_Byte(Y + 1 + 20)
+            X = X << 8 Or Channel_Data_Byte(Y + 2 + 20)
             If (X And Not 64511) Then
                 CheckBoxsq_fm_modu_n.Checked = True
             Else
@@ -263,22 +257,22 @@ Partial Public Class Form1
             End If
 
             '$18 BIT 0~15 
-            X = CInt(Channel_Data_Byte(Y + 1 + 24))
-            X = X << 8 Or (CInt(Channel_Data_Byte(Y + 2 + 24)))
+            X = Channel_Data_Byte(Y + 1 + 24)
+            X = X << 8 Or Channel_Data_Byte(Y + 2 + 24)
             NumericUpDownpkdet_th_l_n.Value = (X And (Bit6 Or Bit5 Or Bit4 Or Bit3 Or Bit2 Or Bit1 Or Bit0))
 
             NumericUpDownpkdet_th_h_n.Value = ((X >> 7) And (Bit6 Or Bit5 Or Bit4 Or Bit3 Or Bit2 Or Bit1 Or Bit0))
 
             '$1C BIT 0~15 
-            X = CInt(Channel_Data_Byte(Y + 1 + 28))
-            X = X << 8 Or (CInt(Channel_Data_Byte(Y + 2 + 28)))
+            X = Channel_Data_Byte(Y + 1 + 28)
+            X = X << 8 Or Channel_Data_Byte(Y + 2 + 28)
             NumericUpDownrssi3_th_l_n.Value = (X And (Bit6 Or Bit5 Or Bit4 Or Bit3 Or Bit2 Or Bit1 Or Bit0))
 
             NumericUpDownrssi3_th_h_n.Value = ((X >> 7) And (Bit6 Or Bit5 Or Bit4 Or Bit3 Or Bit2 Or Bit1 Or Bit0))
 
             '$20 BIT 5 ~15 
-            X = CInt(Channel_Data_Byte(Y + 1 + 32))
-            X = X << 8 Or (CInt(Channel_Data_Byte(Y + 2 + 32)))
+            X = Channel_Data_Byte(Y + 1 + 32)
+            X = X << 8 Or Channel_Data_Byte(Y + 2 + 32)
             If (X And Not 65503) Then
                 CheckBoxsq_pkdet_n.Checked = True
             Else
@@ -286,22 +280,22 @@ Partial Public Class Form1
             End If
 
             '$24 BIT 0~15 
-            X = CInt(Channel_Data_Byte(Y + 1 + 36))
-            X = X << 8 Or (CInt(Channel_Data_Byte(Y + 2 + 36)))
+            X = Channel_Data_Byte(Y + 1 + 36)
+            X = X << 8 Or Channel_Data_Byte(Y + 2 + 36)
             TextBox窄带开启阀值.Text = (X >> 7)
             TextBox窄带关闭阀值.Text = (X And 127)
 
             '$28 BIT 0~15 
-            X = CInt(Channel_Data_Byte(Y + 1 + 40))
-            X = X << 8 Or (CInt(Channel_Data_Byte(Y + 2 + 40)))
+            X = Channel_Data_Byte(Y + 1 + 40)
+            X = X << 8 Or Channel_Data_Byte(Y + 2 + 40)
 
             NumericUpDownnnoise2_th_l_n.Value = (X And (Bit6 Or Bit5 Or Bit4 Or Bit3 Or Bit2 Or Bit1 Or Bit0))
 
             NumericUpDownnoise2_th_h_n.Value = ((X >> 7) And (Bit6 Or Bit5 Or Bit4 Or Bit3 Or Bit2 Or Bit1 Or Bit0))
 
             '$34 BIT 0~15 
-            X = CInt(Channel_Data_Byte(Y + 1 + 44))
-            X = X << 8 Or (CInt(Channel_Data_Byte(Y + 2 + 44)))
+            X = Channel_Data_Byte(Y + 1 + 44)
+            X = X << 8 Or Channel_Data_Byte(Y + 2 + 44)
 
             NumericUpDownwnmodu_th_l_n.Value = (X And (Bit6 Or Bit5 Or Bit4 Or Bit3 Or Bit2 Or Bit1 Or Bit0))
 

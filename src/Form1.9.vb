@@ -62,7 +62,7 @@ Partial Public Class Form1
                             If COM_SelectIndex >= COMToolStripMenuItem.ComboBox.Items.Count Then COM_SelectIndex = 0
                             COMToolStripMenuItem.ComboBox.SelectedIndex = COM_SelectIndex
                             ToolStripStatusLabel端口.Text = COMToolStripMenuItem.ComboBox.Text
-                            SerialPort1.PortName = COMToolStripMenuItem.ComboBox.Text.ToString
+                            SerialPort1.PortName = COMToolStripMenuItem.ComboBox.Text
                             RS232Time = 30
                             SerialPort1.Open()
                             ' Reset after opening so the new port gets its own five attempts.
