@@ -148,9 +148,9 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub DataGridView1_CellValidating(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellValidatingEventArgs) Handles DataGridView1.CellValidating
         Dim TempStr, ch As String
-        Dim US As Double
-        Dim a As Integer
-        a = DataGridView1.CurrentCell.RowIndex
+        Dim Tone As Double
+        Dim RowIndex As Integer
+        RowIndex = DataGridView1.CurrentCell.RowIndex
         If DataGridView1.CurrentCell.ColumnIndex <> 2 And DataGridView1.CurrentCell.ColumnIndex <> 3 Then
             Exit Sub
         End If
@@ -178,16 +178,16 @@ Partial Public Class Form1
             ' Option Strict Off converts the text to Double here. Text that is not a number
             ' throws, and it is left unchanged.
             Try
-                US = e.FormattedValue
+                Tone = e.FormattedValue
             Catch ex As Exception
                 Exit Sub
             End Try
-            If US > 254.1 Or US < 63 Then
+            If Tone > 254.1 Or Tone < 63 Then
                 ch = Column亚音频解码.Items(0)
                 Exit Sub
             End If
             ' Keeps one decimal, so 67 becomes "67.0" and 88.5 stays "88.5".
-            ch = String.Format("{0:###.0}", US)
+            ch = String.Format("{0:###.0}", Tone)
         End If
         ' The new value goes into both lists, so decode and encode can each take any tone entered
         ' in either column. Each list is checked for the value as it is stored, such as "67.0"
@@ -195,7 +195,7 @@ Partial Public Class Form1
         If DataGridView1.CurrentCell.ColumnIndex = 2 Then
             If Me.Column亚音频解码.Items.Contains(e.FormattedValue) = False Then
                 If Me.Column亚音频解码.Items.Contains(ch) = False Then Me.Column亚音频解码.Items.Add(ch)
-                Me.DataGridView1("Column亚音频解码", a).Value = ch
+                Me.DataGridView1("Column亚音频解码", RowIndex).Value = ch
                 If Me.Column亚音频编码.Items.Contains(ch) = False Then
                     Me.Column亚音频编码.Items.Add(ch)
                 End If
@@ -204,7 +204,7 @@ Partial Public Class Form1
         If DataGridView1.CurrentCell.ColumnIndex = 3 Then
             If Me.Column亚音频编码.Items.Contains(e.FormattedValue) = False Then
                 If Me.Column亚音频编码.Items.Contains(ch) = False Then Me.Column亚音频编码.Items.Add(ch)
-                Me.DataGridView1("Column亚音频编码", a).Value = ch
+                Me.DataGridView1("Column亚音频编码", RowIndex).Value = ch
                 If Me.Column亚音频解码.Items.Contains(ch) = False Then
                     Me.Column亚音频解码.Items.Add(ch)
                 End If
@@ -231,7 +231,7 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub ComboBox亚音频解码_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles ComboBox亚音频解码.Validating
         Dim TempStr As String
-        Dim US As Double
+        Dim Tone As Double
         TempStr = Me.ComboBox亚音频解码.Text
         ' The empty check comes first because Substring(0, 1) throws on an empty string.
         If TempStr <> "" AndAlso TempStr.Substring(0, 1) = "D" Then
@@ -248,16 +248,16 @@ Partial Public Class Form1
 
         Else
             Try
-                US = TempStr
+                Tone = TempStr
             Catch ex As Exception
                 Me.ComboBox亚音频解码.Text = Me.ComboBox亚音频解码.Items(0)
                 Exit Sub
             End Try
-            If US > 254.1 Or US < 63 Then
+            If Tone > 254.1 Or Tone < 63 Then
                 Me.ComboBox亚音频解码.Text = Me.ComboBox亚音频解码.Items(0)
                 Exit Sub
             End If
-            Me.ComboBox亚音频解码.Text = String.Format("{0:###.0}", US)
+            Me.ComboBox亚音频解码.Text = String.Format("{0:###.0}", Tone)
         End If
     End Sub
 
@@ -271,7 +271,7 @@ Partial Public Class Form1
 
     Private Sub ComboBox亚音频编码_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles ComboBox亚音频编码.Validating
         Dim TempStr As String
-        Dim US As Double
+        Dim Tone As Double
         TempStr = Me.ComboBox亚音频编码.Text
         If TempStr <> "" AndAlso TempStr.Substring(0, 1) = "D" Then
             If TempStr.Length <> 5 Then
@@ -287,16 +287,16 @@ Partial Public Class Form1
 
         Else
             Try
-                US = TempStr
+                Tone = TempStr
             Catch ex As Exception
                 Me.ComboBox亚音频编码.Text = Me.ComboBox亚音频编码.Items(0)
                 Exit Sub
             End Try
-            If US > 254.1 Or US < 63 Then
+            If Tone > 254.1 Or Tone < 63 Then
                 Me.ComboBox亚音频编码.Text = Me.ComboBox亚音频编码.Items(0)
                 Exit Sub
             End If
-            Me.ComboBox亚音频编码.Text = String.Format("{0:###.0}", US)
+            Me.ComboBox亚音频编码.Text = String.Format("{0:###.0}", Tone)
         End If
     End Sub
 
@@ -321,25 +321,23 @@ Partial Public Class Form1
         e.Handled = True
     End Sub
     ''' <summary>
-    ''' Lays out 80 channel records of 16 bytes each, starting at Tbyte, so channel a begins at
-    ''' Tbyte + a * 16. Bytes 0 and 4 get the frequency and bytes 8 to 13 get fixed fill values.
+    ''' Lays out 80 channel records of 16 bytes each, starting at Address, so channel a begins at
+    ''' Address + a * 16. Bytes 0 and 4 get the frequency and bytes 8 to 13 get fixed fill values.
     ''' Each channel is 0.0125 above the last: from 245.0, channel 79 ends at 245.0 + 79 * 0.0125 =
     ''' 245.9875.
     ''' </summary>
-    Public Sub BandFreqReset(ByVal Tbyte As Integer, ByVal Tint As Double)
-        Dim US As Double
+    Public Sub BandFreqReset(ByVal Address As Integer, ByVal Freq As Double)
         Dim a As Integer
-        US = Tint
         For a = 0 To 79
-            Channel_Freq_Write(Tbyte + a * 16, US)
-            Channel_Freq_Write(Tbyte + a * 16 + 4, US)
-            publicva.Channel_Data_Byte(Tbyte + a * 16 + 9) = 255
-            publicva.Channel_Data_Byte(Tbyte + a * 16 + 8) = 255
-            publicva.Channel_Data_Byte(Tbyte + a * 16 + 11) = 255
-            publicva.Channel_Data_Byte(Tbyte + a * 16 + 10) = 255
-            publicva.Channel_Data_Byte(Tbyte + a * 16 + 12) = 52
-            publicva.Channel_Data_Byte(Tbyte + a * 16 + 13) = 0
-            US = US + 0.0125
+            Channel_Freq_Write(Address + a * 16, Freq)
+            Channel_Freq_Write(Address + a * 16 + 4, Freq)
+            publicva.Channel_Data_Byte(Address + a * 16 + 9) = 255
+            publicva.Channel_Data_Byte(Address + a * 16 + 8) = 255
+            publicva.Channel_Data_Byte(Address + a * 16 + 11) = 255
+            publicva.Channel_Data_Byte(Address + a * 16 + 10) = 255
+            publicva.Channel_Data_Byte(Address + a * 16 + 12) = 52
+            publicva.Channel_Data_Byte(Address + a * 16 + 13) = 0
+            Freq = Freq + 0.0125
         Next a
     End Sub
 
@@ -416,7 +414,6 @@ Partial Public Class Form1
     ''' Band count index n offers band numbers 0 to n and selects the highest one.
     ''' </summary>
     Private Sub ComboBox频段数_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox频段数.SelectedIndexChanged
-        Dim i As Integer
         Select Case Me.ComboBox频段数.SelectedIndex
             Case 0
                 Me.ComboBox频段号.Items.Clear()
@@ -476,21 +473,20 @@ Partial Public Class Form1
     ''' so the grid must have at least 199 rows.
     ''' </summary>
     Private Sub 恢复出厂设置ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 恢复出厂设置ToolStripMenuItem.Click
-        Dim US As Double
+        Dim Freq As Double
         Dim a As Integer
 
         ' Type_Option_Reset runs before the grid is filled.
         Type_Option_Reset()
 
 
-        a = 0
         ' The start frequency is the range minimum. Text that is not a number throws here.
-        US = Me.TextBoxMinFreqRang.Text
+        Freq = Me.TextBoxMinFreqRang.Text
         For a = 0 To CHSUM - 1
             If a < 80 Then
                 ' Five decimals hide the rounding that builds up from adding 0.0125 again and
                 ' again. For example, 245.0125 shows as "245.01250".
-                Me.DataGridView1("Column接收频率", a).Value = String.Format("{0:000.00000}", US)
+                Me.DataGridView1("Column接收频率", a).Value = String.Format("{0:000.00000}", Freq)
                 Me.DataGridView1("Column发射频率", a).Value = Me.DataGridView1("Column接收频率", a).Value
                 Me.DataGridView1("Column亚音频解码", a).Value = Me.Column亚音频解码.Items(0)
                 Me.DataGridView1("Column亚音频编码", a).Value = Me.Column亚音频编码.Items(0)
@@ -506,8 +502,8 @@ Partial Public Class Form1
                 Me.DataGridView1("Column静噪模式", a).Value = Me.Column静噪模式.Items(0)
                 Me.DataGridView1("ColumnQuickCallID", a).Value = Me.ColumnQuickCallID.Items(0)
                 ' Aliases count from 1, so row 0 is "CH.001".
-                Me.DataGridView1("Column信道别名", a).Value = "CH." + String.Format("{0:000}", a + 1).ToString
-                US = US + 0.0125
+                Me.DataGridView1("Column信道别名", a).Value = "CH." + String.Format("{0:000}", a + 1)
+                Freq = Freq + 0.0125
             Else
                 Me.DataGridView1("Column接收频率", a).Value = ""
                 Me.DataGridView1("Column发射频率", a).Value = ""
@@ -537,7 +533,6 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub ComboBoxSpread_Type_Mode_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBoxSpread_Type_Mode.SelectedIndexChanged
         publicva.Type_Mode = ComboBoxSpread_Type_Mode.SelectedIndex
-        Dim a As Integer
         If ComboBoxSpread_Type_Mode.SelectedIndex = 0 Then
             Me.TextBox频段频率1.Enabled = True
             Me.TextBox频段2频率.Enabled = True
@@ -730,7 +725,7 @@ Partial Public Class Form1
     ''' The power-on password must be exactly six digits. Any other length clears it.
     ''' </summary>
     Private Sub TextBox_开机密码_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox_开机密码.LostFocus
-        If Me.TextBox_开机密码.Text.ToString.Length <> 6 Then
+        If Me.TextBox_开机密码.Text.Length <> 6 Then
             Me.TextBox_开机密码.Text = ""
         End If
     End Sub
@@ -739,7 +734,7 @@ Partial Public Class Form1
     ''' Keeps MaxFreq and MinFreq (Hz) in step with the type's widest band (扩频1上限/扩频1下限), and the
     ''' offset limits at 0 to that band's width.
     ''' </summary>
-    Private Sub TextBoxFreqRang_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBoxSpread_MaxBrand_1.TextChanged, TextBoxSpread_MinBrand_1.TextChanged
+    Private Sub TextBoxSpread_Brand_1_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBoxSpread_MaxBrand_1.TextChanged, TextBoxSpread_MinBrand_1.TextChanged
         MaxFreq = Math.Round(Val(TextBoxSpread_MaxBrand_1.Text) * 1000000)
         MinFreq = Math.Round(Val(TextBoxSpread_MinBrand_1.Text) * 1000000)
         SFTMaxFreq = MaxFreq - MinFreq

@@ -46,12 +46,10 @@ Partial Public Class Form1
 
     Private Sub DataGridView1_EditingControlShowing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewEditingControlShowingEventArgs) Handles DataGridView1.EditingControlShowing
         If Me.DataGridView1.CurrentCell.ColumnIndex < 2 Then
-            Dim tb As New DataGridViewTextBoxEditingControl
-            tb = e.Control
+            Dim tb As DataGridViewTextBoxEditingControl = e.Control
             RemoveHandler tb.KeyPress, AddressOf Cells_KeyPress
             AddHandler tb.KeyPress, AddressOf Cells_KeyPress
         ElseIf (Me.DataGridView1.CurrentCell.ColumnIndex = 2 Or Me.DataGridView1.CurrentCell.ColumnIndex = 3) Then
-            EditCellComboBox = New DataGridViewComboBoxEditingControl
             EditCellComboBox = e.Control
             With EditCellComboBox
                 ' DropDown style lets a value be typed that is not in the item list, and MaxLength
@@ -63,8 +61,7 @@ Partial Public Class Form1
             RemoveHandler EditCellComboBox.KeyPress, AddressOf Cells_KeyPress
             AddHandler EditCellComboBox.KeyPress, AddressOf Cells_KeyPress
         ElseIf Me.DataGridView1.CurrentCell.ColumnIndex = CHNameColumnIndex Then    '由于双击时会触发多次EditingControlShowing事件，加上三次“确定”对话框，所以在此处判断解决
-            Dim tbs As New DataGridViewTextBoxEditingControl
-            tbs = e.Control
+            Dim tbs As DataGridViewTextBoxEditingControl = e.Control
             tbs.CharacterCasing = CharacterCasing.Upper
             ' F_KeyPress is cleared for each new edit, so the warning in Cells_KeyPress shows at
             ' most once per edit rather than once per rejected key.
@@ -75,7 +72,6 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Cells_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
-        Dim tmp_Info As String
         If (Me.DataGridView1.CurrentCell.ColumnIndex = CHNameColumnIndex) Then
             ' Char.IsLetterOrDigit also accepts letters outside ASCII. Upper case comes from the
             ' CharacterCasing set in EditingControlShowing.
@@ -94,8 +90,7 @@ Partial Public Class Form1
                 ' Only the first rejected key of an edit shows the message.
                 If F_KeyPress Then
                 Else
-                    tmp_Info = Language
-                    Select Case tmp_Info
+                    Select Case Language
                         Case "en"
                             MsgBox("Please enter the numbers and letters, special symbols + - * /?.", MsgBoxStyle.Information, [Type])
                         Case "zh-CHS"
@@ -145,13 +140,12 @@ Partial Public Class Form1
 
     Private Sub DataGridView3_EditingControlShowing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewEditingControlShowingEventArgs) Handles DataGridView3.EditingControlShowing
         If Me.DataGridView3.CurrentCell.ColumnIndex = 1 Then
-            Dim TextBox_1 As New DataGridViewTextBoxEditingControl
-            TextBox_1 = e.Control
-            AddHandler TextBox_1.KeyPress, AddressOf Cells11_KeyPress
+            Dim TextBox_1 As DataGridViewTextBoxEditingControl = e.Control
+            AddHandler TextBox_1.KeyPress, AddressOf DTMFCells_KeyPress
         End If
     End Sub
 
-    Private Sub Cells11_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub DTMFCells_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
         If Me.DataGridView3.CurrentCell.ColumnIndex = 1 Then
             If (Char.IsDigit(e.KeyChar) Or CStr(e.KeyChar) = "#" Or CStr(e.KeyChar) = "*" _
                 Or CStr(e.KeyChar) = "A" _
@@ -188,16 +182,14 @@ Partial Public Class Form1
     End Sub
 
     Private Sub DataGridView3_CellEndEdit(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView3.CellEndEdit
-        Dim Row_Hang As Integer
-        Dim Col_Lie As Integer
+        Dim RowIndex As Integer
         Dim Row_name As String
-        ' Row and column come from CurrentCell, not from the event arguments.
-        Row_Hang = Me.DataGridView3.CurrentCell.RowIndex
-        Col_Lie = Me.DataGridView3.CurrentCell.ColumnIndex
-        Row_name = Me.DataGridView3("Column别名", Row_Hang).Value
+        ' The row comes from CurrentCell, not from the event arguments.
+        RowIndex = Me.DataGridView3.CurrentCell.RowIndex
+        Row_name = Me.DataGridView3("Column别名", RowIndex).Value
         ' Clearing the alias also clears the DTMF code of the same row. A cell with no value
         ' counts as empty.
-        If ("" = Row_name) Then Me.DataGridView3("ColumnDTMF码", Row_Hang).Value = ""
+        If ("" = Row_name) Then Me.DataGridView3("ColumnDTMF码", RowIndex).Value = ""
     End Sub
     ''datagrideview3所相关的事件
 
@@ -280,7 +272,7 @@ Partial Public Class Form1
         ' The port name is taken over only when the pointer leaves the box, not when the selection
         ' changes. SerialPort rejects a new PortName while the port is open.
         ToolStripStatusLabel端口.Text = COMToolStripMenuItem.ComboBox.Text
-        SerialPort1.PortName = COMToolStripMenuItem.ComboBox.Text.ToString
+        SerialPort1.PortName = COMToolStripMenuItem.ComboBox.Text
     End Sub
 
     ''金属栏的事件
@@ -352,15 +344,15 @@ Partial Public Class Form1
         写频提示框.ShowDialog()
     End Sub
     Private Sub 新建NToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 新建NToolStripMenuItem.Click
-        Dim i_360 As Integer
+        Dim i As Integer
         Me.DataGridView1.EndEdit()
         Me.DataGridView2.EndEdit()
         Me.DataGridView3.EndEdit()
         Type_Option_Reset()
         ' Every channel from 0 to CHSUM - 1 is reset after the option defaults. With CHSUM at 0,
         ' no channel is touched.
-        For i_360 = 0 To CHSUM - 1
-            Channel_Nop(i_360)
+        For i = 0 To CHSUM - 1
+            Channel_Nop(i)
         Next
     End Sub
     Private Sub 打开OToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 打开OToolStripMenuItem.Click
