@@ -9,8 +9,8 @@ Partial Public Class Form1
     ''' or moving a read shifts every later value onto the wrong control.
     ''' </summary>
     Public Sub ReadLine_Text(ByVal File_Name As String)
-        Dim k, RowADDR As Integer
-        Dim ADD_ROW As Boolean = False
+        Dim k, Row As Integer
+        Dim Empty_Row As Boolean = False
         Dim sr As StreamReader
 
         ' The names 信道表 and 语言 are looked up as files in the program's startup folder; any other
@@ -265,11 +265,11 @@ Partial Public Class Form1
 
         ' All 32 DTMF codes come first, then all 32 aliases, not one pair per row. DataGridView3
         ' needs at least 32 rows.
-        For RowADDR = 0 To 31
-            DataGridView3.Item("ColumnDTMF码", RowADDR).Value = sr.ReadLine()
+        For Row = 0 To 31
+            DataGridView3.Item("ColumnDTMF码", Row).Value = sr.ReadLine()
         Next
-        For RowADDR = 0 To 31
-            DataGridView3.Item("Column别名", RowADDR).Value = sr.ReadLine()
+        For Row = 0 To 31
+            DataGridView3.Item("Column别名", Row).Value = sr.ReadLine()
         Next
 
         ComboBox自动关机.SelectedIndex = sr.ReadLine
@@ -326,17 +326,17 @@ Partial Public Class Form1
         ' Each of the CHSUM channels takes exactly 17 lines in either branch: receive and transmit
         ' frequency, then 15 fields. For example, 16 channels take 272 lines.
         For k = 0 To CHSUM - 1
-            ADD_ROW = False
+            Empty_Row = False
             DataGridView1.Item("Column接收频率", k).Value = sr.ReadLine()
             DataGridView1.Item("Column发射频率", k).Value = sr.ReadLine()
             ' A channel with both frequencies empty counts as unused, and its fields are copied as
             ' raw text without any index lookup.
             If DataGridView1.Item("Column接收频率", k).Value = "" Then
                 If DataGridView1.Item("Column发射频率", k).Value = "" Then
-                    ADD_ROW = True
+                    Empty_Row = True
                 End If
             End If
-            If ADD_ROW = True Then
+            If Empty_Row = True Then
                 DataGridView1.Item("Column亚音频解码", k).Value = sr.ReadLine()
                 DataGridView1.Item("Column亚音频编码", k).Value = sr.ReadLine()
                 DataGridView1.Item("Column繁忙禁发", k).Value = sr.ReadLine()

@@ -546,11 +546,8 @@ Partial Public Class Form1
     ''' </summary>
     Private Bit0 As Byte = 1, Bit1 As Byte = 2, Bit2 As Byte = 4, Bit3 As Byte = 8, Bit4 As Byte = 16, Bit5 As Byte = 32, Bit6 As Byte = 64, Bit7 As Byte = 128
     ''' <summary>
-    ''' CHSUM is a field, so it keeps its value between uses and must be set back to 0 before each
-    ''' new sum starts. As an Integer it tops out at 2,147,483,647, so adding values of at most 255
-    ''' stays in range for 8,421,504 additions (8,421,504 × 255 = 2,147,483,520). It is wider than
-    ''' one byte, so where a one-byte result is wanted, take CHSUM And &amp;HFF; for example, 300
-    ''' And &amp;HFF is 44.
+    ''' CHSUM is the channel count: the rows of DataGridView1 and of the channel table in the
+    ''' memory image and in a .dac file.
     ''' </summary>
     Private CHSUM As Integer = 199
 

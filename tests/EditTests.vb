@@ -1,7 +1,7 @@
 Imports Xunit
 
 ''' <summary>
-''' J3, J7, J8, J9, J14, J18: the editing rules of the channel grid, the frequency panel, the DTMF
+''' The editing rules of the channel grid, the frequency panel, the DTMF
 ''' page, the factory door and the type and band boxes.
 ''' </summary>
 <Collection("Program")>
@@ -22,7 +22,7 @@ Public Class EditTests
     End Function
 
     <Fact>
-    Public Sub J3_FactoryChannels_FillEightyRowsFromTheRangeMinimum()
+    Public Sub FactoryChannels_FillEightyRowsFromTheRangeMinimum()
         UI(Sub()
                F.TextBoxMinFreqRang.Text = "144.00000"
                F.DataGridView1("Column接收频率", 150).Value = "145.00000"
@@ -52,7 +52,7 @@ Public Class EditTests
     End Sub
 
     <Fact>
-    Public Sub J7_Grid_SnapsFrequenciesFillsNewRowsAndClearsRows()
+    Public Sub Grid_SnapsFrequenciesFillsNewRowsAndClearsRows()
         UI(Sub() F.新建NToolStripMenuItem.PerformClick())
         UI(Sub() Type(F.DataGridView1, "Column接收频率", 4, "145.007"))
         Assert.Equal("145.00625", Cell("Column接收频率", 4))
@@ -77,7 +77,7 @@ Public Class EditTests
     End Sub
 
     <Fact>
-    Public Sub J7_Grid_TakesTypedTonesIntoBothListsAndSetsTheSquelchMode()
+    Public Sub Grid_TakesTypedTonesIntoBothListsAndSetsTheSquelchMode()
         UI(Sub()
                F.新建NToolStripMenuItem.PerformClick()
                Type(F.DataGridView1, "Column接收频率", 0, "145.5")
@@ -100,7 +100,7 @@ Public Class EditTests
     End Sub
 
     <Fact>
-    Public Sub J8_FrequencyPanel_OffsetAndDirectionFollowEachOther()
+    Public Sub FrequencyPanel_OffsetAndDirectionFollowEachOther()
         UI(Sub()
                F.TextBox接收频率.Text = "145.00000"
                F.TextBox发射频率.Text = "145.60000"
@@ -138,7 +138,7 @@ Public Class EditTests
     End Sub
 
     <Fact>
-    Public Sub J9_DTMF_TakesOnlyDTMFKeysAndClearsCodesWithTheirAlias()
+    Public Sub DTMF_TakesOnlyDTMFKeysAndClearsCodesWithTheirAlias()
         Dim Keys = {New KeyPressEventArgs("c"c), New KeyPressEventArgs("x"c), New KeyPressEventArgs("c"c)}
         UI(Sub()
                Raise(F.TextBox遥晕, "OnKeyPress", Keys(0))
@@ -169,7 +169,7 @@ Public Class EditTests
     End Sub
 
     <Fact>
-    Public Sub J14_FactoryDoorAndPassword()
+    Public Sub FactoryDoorAndPassword()
         Factory.Open()
         Assert.Same(UI(Function() F.TabControl1), UI(Function() F.TabPage3.Parent))
         Assert.True(UI(Function() F.GroupBox7.Visible))
@@ -182,7 +182,7 @@ Public Class EditTests
     End Sub
 
     <Fact>
-    Public Sub J18_TypeAndBandRules()
+    Public Sub TypeAndBandRules()
         ' 打开 leaves F_Type_Mode set, which lets the type mode load its presets.
         publicva.F_Type_Mode = True
         UI(Sub() F.ComboBoxSpread_Type_Mode.SelectedIndex = 0)

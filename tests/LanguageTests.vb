@@ -1,14 +1,14 @@
 Imports Xunit
 
 ''' <summary>
-''' J6: the flags switch every text between Chinese and English, keep the choice in the 语言 file
+''' The flags switch every text between Chinese and English, keep the choice in the 语言 file
 ''' and keep the channel table.
 ''' </summary>
 <Collection("Program")>
 Public Class LanguageTests
 
     <Fact>
-    Public Sub J6_Flags_SwitchTextsKeepTheChoiceAndTheChannels()
+    Public Sub Flags_SwitchTextsKeepTheChoiceAndTheChannels()
         Dim F As Form1 = App.Main
         Dim Kept As String = IO.Path.Combine(Application.StartupPath, "语言")
         UI(Sub()

@@ -2,7 +2,7 @@ Imports System.Text
 Imports Xunit
 
 ''' <summary>
-''' J10, J11, J12, J15, J16, J17: the prompts' sessions with the radio stand-in, as the menus and
+''' The prompts' sessions with the radio stand-in, as the menus and
 ''' buttons start them.
 ''' </summary>
 <Collection("Program")>
@@ -33,7 +33,7 @@ Public Class RadioTests
     End Sub
 
     <Fact>
-    Public Sub J11_Write_PutsChannelsAndDatesIntoTheRadio()
+    Public Sub Write_PutsChannelsAndDatesIntoTheRadio()
         Cable.Connect(Filled(&HFF))
         FillChannelOne()
         Dates(True, False)
@@ -51,7 +51,7 @@ Public Class RadioTests
     End Sub
 
     <Fact>
-    Public Sub J10_Read_BringsTheRadioBackIntoTheForm()
+    Public Sub Read_BringsTheRadioBackIntoTheForm()
         Cable.Connect(Filled(&HFF))
         FillChannelOne()
         Dates(True, True)
@@ -67,7 +67,7 @@ Public Class RadioTests
     End Sub
 
     <Fact>
-    Public Sub J12_NoRadio_GivesUpWithItsMessageAndClosesThePrompt()
+    Public Sub NoRadio_GivesUpWithItsMessageAndClosesThePrompt()
         Cable.Connect(Filled(&HFF))
         ' The list is refreshed on click: a port gone from before the chosen one keeps the choice.
         UI(Sub()
@@ -86,7 +86,7 @@ Public Class RadioTests
     End Sub
 
     <Fact>
-    Public Sub J15_ParameterWriteThenRead_GivesTheCalibrationBack()
+    Public Sub ParameterWriteThenRead_GivesTheCalibrationBack()
         Cable.Connect(Filled(&HFF))
         Factory.Open()
         UI(Sub() F.NumericUpDownSI_CTRL0.Value = 99)
@@ -102,7 +102,7 @@ Public Class RadioTests
     End Sub
 
     <Fact>
-    Public Sub J16_WholeRadioWrite_SendsEveryBlockButPasswordAndUntickedDates()
+    Public Sub WholeRadioWrite_SendsEveryBlockButPasswordAndUntickedDates()
         ' The stored password is "ZZZ" (&H5A), so the session needs it typed.
         Cable.Connect(Filled(&H5A))
         Factory.Open()
@@ -123,7 +123,7 @@ Public Class RadioTests
     End Sub
 
     <Fact>
-    Public Sub J17_PasswordChange_GuardsTheNextWriteAndReadsBack()
+    Public Sub PasswordChange_GuardsTheNextWriteAndReadsBack()
         Cable.Connect(Filled(&HFF))
         FillChannelOne()
         UI(Sub() F.TextBox确认新密码.Text = "123")

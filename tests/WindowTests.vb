@@ -1,13 +1,13 @@
 Imports Xunit
 
 ''' <summary>
-''' J1, J2, J4+J5, J13, J19: the window as Sub Main starts it, its file jobs and its exit.
+''' The window as Sub Main starts it, its file jobs and its exit.
 ''' </summary>
 <Collection("Program")>
 Public Class WindowTests
 
     <Fact>
-    Public Sub J1_Start_OpensTheWindowWithChannelsPortAndLanguage()
+    Public Sub Start_OpensTheWindowWithChannelsPortAndLanguage()
         Dim F As Form1 = App.Main
         Assert.Equal(199, UI(Function() F.DataGridView1.RowCount))
         Assert.True(UI(Function() F.COMToolStripMenuItem.ComboBox.Items.Count) > 0)
@@ -17,7 +17,7 @@ Public Class WindowTests
     End Sub
 
     <Fact>
-    Public Sub J2_New_EmptiesChannelsAndResetsOptions()
+    Public Sub New_EmptiesChannelsAndResetsOptions()
         Dim F As Form1 = App.Main
         UI(Sub()
                F.DataGridView1("Column接收频率", 3).Value = "145.00000"
@@ -31,7 +31,7 @@ Public Class WindowTests
     End Sub
 
     <Fact>
-    Public Sub J4J5_SaveThenOpen_ShowsTheSavedForm()
+    Public Sub SaveThenOpen_ShowsTheSavedForm()
         Dim F As Form1 = App.Main
         Dim File As String = IO.Path.GetTempFileName()
         UI(Sub()
@@ -54,7 +54,7 @@ Public Class WindowTests
     End Sub
 
     <Fact>
-    Public Sub J13_About_ShowsTheVersion()
+    Public Sub About_ShowsTheVersion()
         Dim F As Form1 = App.Main
         Post(Sub() F.关于TCToolStripMenuItem.PerformClick())
         Dim About As AboutBox关于 = CType(WaitForm("AboutBox关于"), AboutBox关于)
@@ -66,7 +66,7 @@ Public Class WindowTests
     End Sub
 
     <Fact>
-    Public Sub J19_Exit_ClosesTheWindow()
+    Public Sub Exit_ClosesTheWindow()
         App.Main.GetType()
         Dim Closed As Boolean = UI(Function()
                                        Dim Second As New Form1
