@@ -77,13 +77,13 @@ Partial Public Class Form1
             ' CharacterCasing set in EditingControlShowing.
             If e.KeyChar = ControlChars.Back _
                                     Or Char.IsLetterOrDigit(e.KeyChar) _
-                                    Or CStr(e.KeyChar) = "." _
-                                    Or CStr(e.KeyChar) = "+" _
-                                    Or CStr(e.KeyChar) = "-" _
-                                    Or CStr(e.KeyChar) = "*" _
-                                    Or CStr(e.KeyChar) = "/" _
-                                    Or CStr(e.KeyChar) = "#" _
-                                    Or CStr(e.KeyChar) = "?" Then
+                                    Or e.KeyChar = "." _
+                                    Or e.KeyChar = "+" _
+                                    Or e.KeyChar = "-" _
+                                    Or e.KeyChar = "*" _
+                                    Or e.KeyChar = "/" _
+                                    Or e.KeyChar = "#" _
+                                    Or e.KeyChar = "?" Then
                 e.Handled = False
             Else
                 e.Handled = True
@@ -102,16 +102,16 @@ Partial Public Class Form1
                 End If
             End If
         ElseIf Me.DataGridView1.CurrentCell.ColumnIndex = Me.DataGridView1("ColumnANIID", 0).ColumnIndex Then
-            If (Char.IsDigit(e.KeyChar) Or CStr(e.KeyChar) = "#" Or CStr(e.KeyChar) = "*" _
-                Or CStr(e.KeyChar) = "A" _
-                Or CStr(e.KeyChar) = "B" _
-                Or CStr(e.KeyChar) = "C" _
-                Or CStr(e.KeyChar) = "D" _
+            If (Char.IsDigit(e.KeyChar) Or e.KeyChar = "#" Or e.KeyChar = "*" _
+                Or e.KeyChar = "A" _
+                Or e.KeyChar = "B" _
+                Or e.KeyChar = "C" _
+                Or e.KeyChar = "D" _
                 Or e.KeyChar = ControlChars.Back _
-                Or CStr(e.KeyChar) = "a" _
-                Or CStr(e.KeyChar) = "b" _
-                Or CStr(e.KeyChar) = "c" _
-                Or CStr(e.KeyChar) = "d") Then
+                Or e.KeyChar = "a" _
+                Or e.KeyChar = "b" _
+                Or e.KeyChar = "c" _
+                Or e.KeyChar = "d") Then
                 ' Lowercase a to d are turned into uppercase, so the cell only ever holds 0-9,
                 ' A-D, * and #.
                 If (Char.IsLower(e.KeyChar)) Then e.KeyChar = Char.ToUpper(e.KeyChar)
@@ -124,10 +124,10 @@ Partial Public Class Form1
             ' a second one.
             If Char.IsDigit(e.KeyChar) _
                 Or e.KeyChar = ControlChars.Back _
-                Or CStr(e.KeyChar) = "." Then
+                Or e.KeyChar = "." Then
                 e.Handled = False
             ElseIf (Me.DataGridView1.CurrentCellAddress.X = 2 Or Me.DataGridView1.CurrentCellAddress.X = 3) Then
-                If CStr(e.KeyChar) = "D" Or CStr(e.KeyChar) = "N" Or CStr(e.KeyChar) = "I" Then
+                If e.KeyChar = "D" Or e.KeyChar = "N" Or e.KeyChar = "I" Then
                     e.Handled = False
                 Else
                     e.Handled = True
@@ -147,16 +147,16 @@ Partial Public Class Form1
 
     Private Sub DTMFCells_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
         If Me.DataGridView3.CurrentCell.ColumnIndex = 1 Then
-            If (Char.IsDigit(e.KeyChar) Or CStr(e.KeyChar) = "#" Or CStr(e.KeyChar) = "*" _
-                Or CStr(e.KeyChar) = "A" _
-                Or CStr(e.KeyChar) = "B" _
-                Or CStr(e.KeyChar) = "C" _
-                Or CStr(e.KeyChar) = "D" _
+            If (Char.IsDigit(e.KeyChar) Or e.KeyChar = "#" Or e.KeyChar = "*" _
+                Or e.KeyChar = "A" _
+                Or e.KeyChar = "B" _
+                Or e.KeyChar = "C" _
+                Or e.KeyChar = "D" _
                 Or e.KeyChar = ControlChars.Back _
-                Or CStr(e.KeyChar) = "a" _
-                Or CStr(e.KeyChar) = "b" _
-                Or CStr(e.KeyChar) = "c" _
-                Or CStr(e.KeyChar) = "d") Then
+                Or e.KeyChar = "a" _
+                Or e.KeyChar = "b" _
+                Or e.KeyChar = "c" _
+                Or e.KeyChar = "d") Then
                 If (Char.IsLower(e.KeyChar)) Then e.KeyChar = Char.ToUpper(e.KeyChar)
                 e.Handled = False
             Else
@@ -199,10 +199,10 @@ Partial Public Class Form1
 
     ''datagrideview2所相关的事件
     Private Sub TextBox发射频率_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox发射频率.KeyPress
-        If Char.IsDigit(e.KeyChar) Or e.KeyChar = ControlChars.Back Or CStr(e.KeyChar) = "." Then
+        If Char.IsDigit(e.KeyChar) Or e.KeyChar = ControlChars.Back Or e.KeyChar = "." Then
             ' A second '.' is rejected, so the text holds at most one decimal point. Typing is
             ' limited to digits, backspace and '.'.
-            If CStr(e.KeyChar) = "." And InStr(TextBox发射频率.Text, ".") > 0 Then
+            If e.KeyChar = "." And InStr(TextBox发射频率.Text, ".") > 0 Then
                 e.Handled = True
             Else
                 e.Handled = False
@@ -213,8 +213,8 @@ Partial Public Class Form1
     End Sub
 
     Private Sub TextBox接收频率_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox接收频率.KeyPress
-        If Char.IsDigit(e.KeyChar) Or e.KeyChar = ControlChars.Back Or CStr(e.KeyChar) = "." Then
-            If CStr(e.KeyChar) = "." And InStr(TextBox接收频率.Text, ".") > 0 Then
+        If Char.IsDigit(e.KeyChar) Or e.KeyChar = ControlChars.Back Or e.KeyChar = "." Then
+            If e.KeyChar = "." And InStr(TextBox接收频率.Text, ".") > 0 Then
                 e.Handled = True
             Else
                 e.Handled = False
@@ -225,8 +225,8 @@ Partial Public Class Form1
     End Sub
 
     Private Sub TextBox差频值_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox差频值.KeyPress
-        If Char.IsDigit(e.KeyChar) Or e.KeyChar = ControlChars.Back Or CStr(e.KeyChar) = "." Then
-            If CStr(e.KeyChar) = "." And InStr(TextBox差频值.Text, ".") > 0 Then
+        If Char.IsDigit(e.KeyChar) Or e.KeyChar = ControlChars.Back Or e.KeyChar = "." Then
+            If e.KeyChar = "." And InStr(TextBox差频值.Text, ".") > 0 Then
                 e.Handled = True
             Else
                 e.Handled = False

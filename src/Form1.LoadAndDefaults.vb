@@ -130,7 +130,7 @@ Partial Public Class Form1
         Dim str_Freq As String
         Dim int_Freq As Integer
         Dim int5K, int625K As Integer '将百位至十万的数.
-        Dim Muti As Integer
+        Dim Multiplier As Integer
         Dim FreqAfter_5K, FreqAfter_625K As Integer
         ' Formatting rounds to five decimals, so anything finer than 10 Hz is lost before
         ' snapping.
@@ -146,16 +146,16 @@ Partial Public Class Form1
         If MaxFreq_Temp / 10 >= int_Freq And int_Freq >= MinFreq_Temp / 10 Then
             ' Assigning the Double quotient to an Integer rounds to the nearest multiple, not
             ' down, and an exact .5 goes to the even one.
-            Muti = int_Freq / 625 '乘数为商及求余的商
+            Multiplier = int_Freq / 625 '乘数为商及求余的商
             If int625K > 1250 Then '求明显的余数。
-                Muti = Muti + 1
+                Multiplier = Multiplier + 1
             End If
-            FreqAfter_625K = Muti * 625
-            Muti = int_Freq / 500 '乘数为商及求余的商
+            FreqAfter_625K = Multiplier * 625
+            Multiplier = int_Freq / 500 '乘数为商及求余的商
             If int5K > 1000 Then '求明显的余数。
-                Muti = Muti + 1
+                Multiplier = Multiplier + 1
             End If
-            FreqAfter_5K = Muti * 500
+            FreqAfter_5K = Multiplier * 500
             ' On a tie the 6.25K result wins, because only a strictly smaller 5K error picks 5K.
             If Math.Abs(FreqAfter_625K - int_Freq) > Math.Abs(FreqAfter_5K - int_Freq) Then
 

@@ -217,7 +217,7 @@ Partial Public Class Form1
     ''' case.
     ''' </summary>
     Private Sub ComboBox亚音频编码_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ComboBox亚音频编码.KeyPress
-        If CStr(e.KeyChar) = "D" Or CStr(e.KeyChar) = "N" Or CStr(e.KeyChar) = "I" Or Char.IsDigit(e.KeyChar) = True Or CStr(e.KeyChar) = "." Or e.KeyChar = ControlChars.Back Then
+        If e.KeyChar = "D" Or e.KeyChar = "N" Or e.KeyChar = "I" Or Char.IsDigit(e.KeyChar) = True Or e.KeyChar = "." Or e.KeyChar = ControlChars.Back Then
             e.Handled = False
             Exit Sub
         End If
@@ -262,7 +262,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub ComboBox亚音频解码_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ComboBox亚音频解码.KeyPress
-        If CStr(e.KeyChar) = "D" Or CStr(e.KeyChar) = "N" Or CStr(e.KeyChar) = "I" Or Char.IsDigit(e.KeyChar) = True Or CStr(e.KeyChar) = "." Or e.KeyChar = ControlChars.Back Then
+        If e.KeyChar = "D" Or e.KeyChar = "N" Or e.KeyChar = "I" Or Char.IsDigit(e.KeyChar) = True Or e.KeyChar = "." Or e.KeyChar = ControlChars.Back Then
             e.Handled = False
             Exit Sub
         End If
