@@ -41,9 +41,16 @@ Public Module App
         Main_.Invoke(Work)
     End Sub
 
-    ''' <summary>Starts Work on the UI thread without waiting, for what opens a modal dialog.</summary>
-    Public Sub Post(ByVal Work As Action)
-        Main_.BeginInvoke(Work)
+    ''' <summary>
+    ''' Starts Work on the UI thread without waiting, for what opens a modal dialog; Finish waits for
+    ''' the rest of it after the dialog.
+    ''' </summary>
+    Public Function Post(ByVal Work As Action) As IAsyncResult
+        Return Main_.BeginInvoke(Work)
+    End Function
+
+    Public Sub Finish(ByVal Posted As IAsyncResult)
+        Main_.EndInvoke(Posted)
     End Sub
 
     Public Sub Wait(ByVal Done As Func(Of Boolean), Optional ByVal Seconds As Integer = 20)

@@ -175,8 +175,9 @@ Public Class EditTests
         Assert.True(UI(Function() F.GroupBox7.Visible))
         Assert.Same(UI(Function() F.TabControl1), UI(Function() F.TabPage6.Parent))
         UI(Sub() F.TextBox密码.Text = "123456")
-        Post(Sub() F.Button1.PerformClick())
+        Dim Clicked As IAsyncResult = Post(Sub() F.Button1.PerformClick())
         Assert.Contains("密码错误", AnswerMessage())
+        Finish(Clicked)
         Assert.False(UI(Function() F.GroupBox7.Visible))
         Assert.Null(UI(Function() F.TabPage6.Parent))
     End Sub

@@ -13,8 +13,9 @@ Public Module Factory
                F.TabControl1.SelectedTab = F.TabPage3
                F.TextBox密码.Text = "771081"
            End Sub)
-        Post(Sub() F.Button1.PerformClick())
+        Dim Clicked As IAsyncResult = Post(Sub() F.Button1.PerformClick())
         AnswerMessage()
+        Finish(Clicked)
     End Sub
 
     ''' <summary>Shows the button's page, then clicks it; run on the UI thread.</summary>
