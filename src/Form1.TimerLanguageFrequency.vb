@@ -311,10 +311,12 @@ Partial Public Class Form1
             Temp_freq = Val(TextBox发射频率.Text)
             Temp_freq = Freq_Change_Value(Temp_freq, MaxFreq, MinFreq)
             ' A result of 0 from Freq_Change_Value is treated as out of range and falls back to
-            ' 144.
+            ' 144. The box holds it before the message takes the focus, since the handler of the
+            ' box that gets the focus reads this one while the message is open.
             If Temp_freq = 0 Then
-                MsgBox_Freq()
                 Temp_freq = 144
+                TextBox发射频率.Text = String.Format("{0:000.00000}", Temp_freq)
+                MsgBox_Freq()
             End If
         End If
         ' For example, 145.5 shows as "145.50000" and 50 as "050.00000".
@@ -331,8 +333,9 @@ Partial Public Class Form1
             Temp_freq = Val(TextBox接收频率.Text)
             Temp_freq = Freq_Change_Value(Temp_freq, MaxFreq, MinFreq)
             If Temp_freq = 0 Then
-                MsgBox_Freq()
                 Temp_freq = 144
+                TextBox接收频率.Text = String.Format("{0:000.00000}", Temp_freq)
+                MsgBox_Freq()
             End If
         End If
 

@@ -129,6 +129,17 @@ Public Class EditTests
              End Sub)
         Assert.Contains("5K", AnswerMessage())
         Assert.Equal("144.00000", UI(Function() F.TextBox发射频率.Text))
+        ' The message takes the focus, so the box that got it runs its LostFocus while the message
+        ' is open; it reads 接收频率, which holds 144 by then, not ".".
+        Dim Posted As IAsyncResult = Post(Sub()
+                                              F.TextBox接收频率.Text = "."
+                                              Raise(F.TextBox接收频率, "OnLostFocus", EventArgs.Empty)
+                                          End Sub)
+        WaitForm("MessageBoxForm")
+        UI(Sub() Raise(F.TextBox发射频率, "OnLostFocus", EventArgs.Empty))
+        Assert.Contains("5K", AnswerMessage())
+        Finish(Posted)
+        Assert.Equal("144.00000", UI(Function() F.TextBox接收频率.Text))
         ' The encode box checks its own text.
         UI(Sub()
                F.ComboBox亚音频编码.Text = "300"
